@@ -1,0 +1,603 @@
+Option Compare Text
+Option Strict Off
+Option Explicit On
+
+Partial Public Class dsRalvaNia
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class T_YardG2T2Row
+        Inherits Global.System.Data.DataRow
+        
+        Private tableT_YardG2T2 As T_YardG2T2DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH7Null()
+            Me(Me.tableT_YardG2T2.H7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH8Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T2.H8Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH8Null()
+            Me(Me.tableT_YardG2T2.H8Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH9Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T2.H9Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH9Null()
+            Me(Me.tableT_YardG2T2.H9Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class T_YardG2T3Row
+        Inherits Global.System.Data.DataRow
+        
+        Private tableT_YardG2T3 As T_YardG2T3DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableT_YardG2T3 = CType(Me.Table,T_YardG2T3DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H1() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H1Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H1' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H10() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H10Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H10' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H11() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H11Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H11' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H11Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H12() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H12Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H12' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H13() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H13Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H13' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H14() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H14Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H14' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H15() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H15Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H15' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H15Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H16() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H16Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H16' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H16Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H17() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H17Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H17' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H17Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H18() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H18Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H18' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H18Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H19() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H19Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H19' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H19Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H2() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H2Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H2' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H20() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H20Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H20' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H20Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H21() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H21Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H21' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H21Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H22() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H22Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H22' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H22Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H23() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H23Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H23' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H23Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H24() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H24Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H24' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H24Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H25() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H25Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H25' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H25Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H26() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H26Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H26' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H26Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H27() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H27Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H27' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H27Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H3() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H3Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H3' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H4() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H4Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H4' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H5() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H5Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H5' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H6() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H6Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H6' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H7() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H7Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H7' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H8() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H8Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H8' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property H9() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableT_YardG2T3.H9Column),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'T_YardG2T3' にある列 'H9' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.H9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableT_YardG2T3.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableT_YardG2T3.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH1Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH1Null()
+            Me(Me.tableT_YardG2T3.H1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH10Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H10Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH10Null()
+            Me(Me.tableT_YardG2T3.H10Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH11Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H11Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH11Null()
+            Me(Me.tableT_YardG2T3.H11Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH12Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H12Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH12Null()
+            Me(Me.tableT_YardG2T3.H12Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH13Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H13Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH13Null()
+            Me(Me.tableT_YardG2T3.H13Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH14Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H14Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH14Null()
+            Me(Me.tableT_YardG2T3.H14Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH15Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H15Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH15Null()
+            Me(Me.tableT_YardG2T3.H15Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH16Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H16Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH16Null()
+            Me(Me.tableT_YardG2T3.H16Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH17Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H17Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH17Null()
+            Me(Me.tableT_YardG2T3.H17Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH18Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H18Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetH18Null()
+            Me(Me.tableT_YardG2T3.H18Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsH19Null() As Boolean
+            Return Me.IsNull(Me.tableT_YardG2T3.H19Column)
+        End Function
+        
+    End Class
+    
+End Class

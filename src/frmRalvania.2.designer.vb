@@ -1,0 +1,86 @@
+Option Strict Off
+Option Explicit On
+Partial Public Class frmRalvaNia
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナによって生成されたコード "
+    Friend WithEvents btnSoftKB9 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB8 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB7 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB6 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB5 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB4 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB3 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB2 As System.Windows.Forms.Button
+    Friend WithEvents btnSoftKB1 As System.Windows.Forms.Button
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents pnlSelfHalf As System.Windows.Forms.Panel
+    Friend WithEvents pnlWether As System.Windows.Forms.Panel
+    Friend WithEvents chkIniZ9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkIniZ8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkIniHdcpRound As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlIniMemoSize As System.Windows.Forms.Panel
+    Friend WithEvents Label367 As System.Windows.Forms.Label
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label368 As System.Windows.Forms.Label
+    Friend WithEvents lblCiCourseKatakana As System.Windows.Forms.Label
+    Friend WithEvents pnlPageMoveLeftRight As System.Windows.Forms.Panel
+    Friend WithEvents btnMovePageUp As System.Windows.Forms.Button
+    Friend WithEvents btnMovePageDown As System.Windows.Forms.Button
+    Friend WithEvents pnlPageMoveUpDown As System.Windows.Forms.Panel
+    Friend WithEvents pnlCourcePage As System.Windows.Forms.Panel
+    Friend WithEvents pnlDBPage As System.Windows.Forms.Panel
+    Friend WithEvents pnlScorePage As System.Windows.Forms.Panel
+    Friend WithEvents pnlScPlayerCmb As System.Windows.Forms.Panel
+    Friend WithEvents pnlScSortClub As System.Windows.Forms.Panel
+    Friend WithEvents lblIniMemoSize As System.Windows.Forms.Label
+    Friend WithEvents cmbIniMemoSize As System.Windows.Forms.ComboBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents btnCourseInfoRecover As System.Windows.Forms.Button
+    Friend WithEvents btnCiClearPar As System.Windows.Forms.Button
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents btnCiClearHDCP As System.Windows.Forms.Button
+    Friend WithEvents pnlPageMove As System.Windows.Forms.Panel
+    Friend WithEvents chkCiDisableClub As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl27HCourse As System.Windows.Forms.Label
+    Friend WithEvents lblScBackCourse As System.Windows.Forms.Label
+    Friend WithEvents lblScFrontCourse As System.Windows.Forms.Label
+    Friend WithEvents btnScShowAllCoursePlay As System.Windows.Forms.Button
+    Friend WithEvents btnScOldClubNameToNewName As System.Windows.Forms.Button
+    Friend WithEvents lblCiCourseVerNo As System.Windows.Forms.Label
+    Friend WithEvents lblCiOldCourseName As System.Windows.Forms.Label
+    Friend WithEvents chkShowAllScore As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlScCompe As System.Windows.Forms.Panel
+    Friend WithEvents chkScSetCompe As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlScMemo As System.Windows.Forms.Panel
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents btnCnvCsvToMember As System.Windows.Forms.Button
+    Friend WithEvents lblScPageTitle As System.Windows.Forms.Label
+    Friend WithEvents pnlCompeGrp As System.Windows.Forms.Panel
+    Friend WithEvents lblCompeGrpNo As System.Windows.Forms.Label
+    Friend WithEvents txtCompeGrpNo As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCompeStartCourse As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCompeStartTime As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents btnMeiboSetColParam As System.Windows.Forms.Button
+    Friend WithEvents btnMbGrpNoClear As System.Windows.Forms.Button
+    Friend WithEvents lblScCompeWarning As System.Windows.Forms.Label
+    Friend WithEvents btnScPeriaSetColParam As System.Windows.Forms.Button
+    Friend WithEvents btnStAnalizeSetColParam As System.Windows.Forms.Button
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents txtCompeStartTime As System.Windows.Forms.TextBox
+    Friend WithEvents lblCompeStartNote As System.Windows.Forms.Label
+    Friend WithEvents btnGetCompeGrpList As System.Windows.Forms.Button
+    Friend WithEvents dgrdCompeGrpList As System.Windows.Forms.DataGrid
+    Friend WithEvents pnlCompeGrpList As System.Windows.Forms.Panel
+    Friend WithEvents btnCloseCompeGrpList As System.Windows.Forms.Button
+    Friend WithEvents btnInsatuCompeGrpList As System.Windows.Forms.Button
+    Friend WithEvents chkCompeGrpListFurigana As System.Windows.Forms.CheckBox
+    Friend WithEvents txtCompeGrpMeetTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents txtCompeGrpDate As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents pnlTourokuMemberN As System.Windows.Forms.Panel
+    Friend WithEvents btnMbAutoGrp As System.Windows.Forms.Button
+#End Region
+End Class
