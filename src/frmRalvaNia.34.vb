@@ -14,7 +14,6 @@ Partial Public Class frmRalvaNia
     ''' Returned by the handicap functions when no value is set, and checked in the arrays
     ''' ScGetCourseData fills.
     ''' </summary>
-    Private Const NG As Integer = -999
     Private Const AllCourseStr As String = "全スコアカード"
 
     Private CourseInputBtnName As String
