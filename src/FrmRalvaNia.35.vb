@@ -418,6 +418,7 @@ Partial Public Class frmRalvaNia
                 ' directly below them on the putt row.
                 txtScSum.AddNewTextBox()
                 AddHandler txtScSum(i).KeyUp, AddressOf txtScSum_KeyUpHandler
+                AddHandler txtScSum(i).Validating, AddressOf txtScSum_Validating
                 txtScSum(i).Size = New Size(txtScSumWdth, txtHght)
                 txtScSum(i).MaxLength = 3
                 txtScSum(i).TextAlign = HorizontalAlignment.Center

@@ -9,7 +9,7 @@ Partial Public Class frmRalvaNia
     Inherits System.Windows.Forms.Form
 
     Private Sub frmRalvaNia_Load(ByVal sender As System.Object, _
-                     ByVal e As System.EventArgs)
+                     ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MbMdbPath As String
         Dim TmpMdbPath As String
         Dim CompeDir As IO.DirectoryInfo
@@ -304,7 +304,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
     Private Sub tabRalvaNia_SelectedIndexChanged(ByVal sender As Object, _
-                                                ByVal e As System.EventArgs)
+                                                ByVal e As System.EventArgs) Handles tabRalvaNia.SelectedIndexChanged
         ' Ignores tab changes made during form load.
         If FormLoadCompleted = False Then
             Exit Sub

@@ -396,7 +396,7 @@ Partial Public Class frmRalvaNia
         SetDgrdPlayNamePos()
     End Sub
 
-    Private Sub frmRalvaNia_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmRalvaNia_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         If tabRalvaNia.SelectedTab Is tpgScore Then
             ' The normal-view size is stored only when full view is off, so the screen-sized form
             ' never overwrites the size that unchecking chkShowAllScore restores.
@@ -559,7 +559,7 @@ Partial Public Class frmRalvaNia
             pnlInitPage.Top = PageShiftUPDwnI * 100
         End If
     End Sub
-    Private Sub MovePageRightLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MovePageRightLeft_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMovePageRight.Click, btnMovePageLeft.Click
         If sender Is btnMovePageRight Then
             ' The same rule as vertical paging applies: right always steps, left steps only while
             ' below zero, so the page never shifts right of its home position.

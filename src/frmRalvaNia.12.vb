@@ -118,7 +118,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub btnReturnOrgPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReturnOrgPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReturnOrgPage.Click
         Me.Cursor = Cursors.Default
         ' Only the first flag that is set decides the return page; the mask is removed in every
         ' case.
@@ -576,7 +576,7 @@ ContLoop:
 
 #Region " JGAHDCP入力欄表示<<<             "
 
-    Private Sub txtMeiboJGAHdcp_Enter(sender As Object, e As System.EventArgs)
+    Private Sub txtMeiboJGAHdcp_Enter(sender As Object, e As System.EventArgs) Handles txtMeiboJGAHdcp.Enter
         ' JGAHdcp入力時
 
 
@@ -663,7 +663,7 @@ ContLoop:
 #End Region
 
 #Region "RalvaNiaの動画マニュアル"
-    Private Sub btnMovieManual_Click(sender As Object, e As EventArgs)
+    Private Sub btnMovieManual_Click(sender As Object, e As EventArgs) Handles btnMovieManual.Click
         'コンペモードならコンペ用HPに飛ばす
         If UserDataMode = 3 Then
             System.Diagnostics.Process.Start("https://videos.example/watch?v=compe")

@@ -64,7 +64,7 @@ Partial Public Class frmRalvaNia
     '*	備　考：
     '*	制定履歴：	2003/01/02	新規制定　
     '******************************************************************************************
-    Private Sub btnDbg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDbg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDbg.Click
 
         ' The test is for Alt alone, so Alt combined with Shift or Ctrl does not open the input
         ' box.

@@ -308,7 +308,7 @@ Partial Public Class frmRalvaNia
 	'************************************************************************
 	'   色設定（新）
 	'************************************************************************
-	Private Sub lblAlbtrs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub lblAlbtrs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblAlbtrs.Click, lblEagle.Click, lblBirdie.Click, lblPar.Click, lblBogey.Click, lblDblBgy.Click, lblTrplBgy.Click, lblOthers.Click
 		Dim lbl As Label
 		Dim ColorDialog1 As ColorDialog
 
@@ -331,7 +331,7 @@ Partial Public Class frmRalvaNia
 	'************************************************************************
 	'   初期設定項目入力
 	'************************************************************************
-    Private Sub pnlInit_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pnlInit_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnlInitPage.Enter
         ' Entering the panel alone marks the settings as touched, whether or not anything is
         ' changed.
         IniAnyActionToInit = True
@@ -360,7 +360,7 @@ Partial Public Class frmRalvaNia
     '*************************
     'バックアップファイル削除
     '*************************
-    Private Sub btnIniDeleteBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIniDeleteBackUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIniDeleteBackUp.Click
         Dim ssPath_Del As String
         Dim i As Integer
         Dim tmpStr As String
@@ -725,7 +725,7 @@ GetDt_IsNotUp:
     'フォームクロージング
     '#############################################################################################
 
-    Private Sub frmRalvaNia_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmRalvaNia_Closing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 
         Dim IsOldFileNo As Boolean
         Dim ssPathData As String

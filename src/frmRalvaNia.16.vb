@@ -85,7 +85,7 @@ Partial Public Class frmRalvaNia
         End Try     '**エラー時処理
 
     End Function
-    Private Sub tpgDB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub tpgDB_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tpgDB.Validating
 
         ' The search data is rebuilt only when some action on this tab changed the data, to avoid
         ' the wait when nothing changed.
@@ -96,7 +96,7 @@ Partial Public Class frmRalvaNia
         End If
 
     End Sub
-    Private Sub chkInitDeleteScoreDB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkInitDeleteScoreDB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkInitDeleteScoreDB.CheckedChanged
         If chkInitDeleteScoreDB.Checked = True Then
             ' The delete warning panel is visible only while the option is checked.
             pnlDbScoreDelete.Visible = True
@@ -325,7 +325,7 @@ Partial Public Class frmRalvaNia
 #End Region
 #Region "第２版データのインポート"
     Private Sub btnIniImportTables_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles btnIniImportTables.Click
         Dim CourseDataFile As String = ""      ' 現在使用中のDB名
         Dim BkupQuestion As String
         Dim OrgDataDbMdb As String = ""
@@ -418,7 +418,7 @@ Partial Public Class frmRalvaNia
 #End Region
 
 #Region "外部メモリへ全データをコピー（アップグレード機能）"
-    Private Sub Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.Click
         ShowHdDriveList()
     End Sub
     Private Sub ShowHdDriveList()
@@ -497,7 +497,7 @@ Partial Public Class frmRalvaNia
         End Try
     End Sub
     Private Sub btnIniSaveCurData_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs)
+            ByVal e As System.EventArgs) Handles btnIniSaveCurData.Click
         '*****************************************************************************
         '機能： 現在のデータベースの全データ保存
         '   

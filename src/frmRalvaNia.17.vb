@@ -384,7 +384,7 @@ ErrBkUp:
         Me.tabRalvaNia.SelectedTab = Me.tpgScore
     End Sub
 
-    Private Sub btnInitDeleteDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnInitDeleteDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInitDeleteDB.Click
         '選択された指定データを削除する
         Dim Cmd As OleDbCommand = cnRalvaNia.CreateCommand()
         Dim DelLimit As Date
@@ -487,7 +487,7 @@ ErrBkUp:
         End Try
     End Sub
 
-    Private Sub pnlDB2_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlDB2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlDB2.Enter
         ' Set as soon as the panel is entered, whether or not data is actually changed.
         DbAnyActionToData = True
     End Sub
@@ -529,7 +529,7 @@ ErrBkUp:
 
     End Sub
 
-    Private Sub btnDelAllPlayDataForSmp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDelAllPlayDataForSmp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelAllPlayDataForSmp.Click
         Dim CurClubName As String
         Dim CurID, CurYear, RowCount, i As Integer
 
@@ -621,7 +621,7 @@ ErrBkUp:
 
     End Sub
 
-    Private Sub rbtnClubKensakuKenbetu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rbtnClubKensakuKenbetu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnClubKensakuKenbetu.CheckedChanged
         ' CheckedChanged also fires while the form is being set up; the filter is applied only
         ' after FormLoadCompleted is set.
         If FormLoadCompleted Then
@@ -675,7 +675,7 @@ ErrBkUp:
 
     End Sub
 
-    Private Sub cmbClubKensakuKen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbClubKensakuKen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbClubKensakuKen.SelectedIndexChanged
         If FormLoadCompleted Then
             CiSetClubKensakuFilter()
         End If

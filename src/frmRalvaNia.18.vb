@@ -153,7 +153,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub btnDeleteCourseInfo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteCourseInfo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDeleteCourseInfo.Click
         Dim ClubNameS As String
         Dim SelectedIndex As Integer
         Dim ClubID As Integer
@@ -229,7 +229,7 @@ Partial Public Class frmRalvaNia
         Next
     End Sub
 
-    Private Sub lblTeeName_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblTeeName_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTeeName.MouseDown
 
         ' Needs Ctrl on its own; Ctrl with Shift or Alt does nothing.
         If (System.Windows.Forms.Control.ModifierKeys <> System.Windows.Forms.Keys.Control) Then Exit Sub
@@ -461,7 +461,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub lblCiClubNameKensaku_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lblCiClubNameKensaku_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblCiClubNameKensaku.MouseUp
         Dim ClubID As Integer
         Dim ClubFullName As String
         Dim Kensaku As String
@@ -568,7 +568,7 @@ Partial Public Class frmRalvaNia
         btnShowLastScore.Enabled = False
     End Sub
 
-    Private Sub btnShowLastScore_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnShowLastScore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowLastScore.Click
         Dim Row As System.Data.DataRow
         Dim ClubID As Integer
         Dim PlayInfoID As Integer

@@ -427,7 +427,7 @@ ExitReadJGARate:
     End Sub
 
 
-    Private Sub btnNewCourseInfoData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewCourseInfoData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCourseInfoData.Click
 
         ' The current screen is saved before it is cleared for a new entry.
         CiUpdateClubData()
@@ -436,7 +436,7 @@ ExitReadJGARate:
         CiSetCourseInfoCurrentID(-2)
 
     End Sub
-    Private Sub tpgCourse_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub tpgCourse_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tpgCourse.Validating
 
         If Not CiUpdateClubData() Then
             MsgBox("画面で入力中のデータは正常に登録されませんでした。")

@@ -121,7 +121,7 @@ Partial Public Class frmRalvaNia
     ''' CourseOpt7 is the stored version that modes 2 and 5 compare against CourseNo. Setting it to
     ''' N makes those modes skip every file with CourseNo of N or less.
     ''' </summary>
-    Private Sub btnSetNewVerAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSetNewVerAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetNewVerAll.Click
         If MsgBox("全コースの ClubVerNo を " & txtNewVerNo.Text & " に変更します。よろしいですか。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
             Exit Sub
         End If
@@ -133,7 +133,7 @@ Partial Public Class frmRalvaNia
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnImportClubData_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnImportClubData_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnImportClubData.MouseUp
         Dim SendImp_filename As String = ""
         Dim Msg1 As String = ""
         Dim Dir1 As String
@@ -552,7 +552,7 @@ Partial Public Class frmRalvaNia
         End Try
     End Function
 
-    Private Sub btnCheckImportData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCheckImportData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheckImportData.Click
         Dim StrFolder As String
         StrFolder = "C:\RalvaNia_Project\ExpImp_Test\"
         CmpStringsOfTwoDir(StrFolder & "ClubUpDateFiles_Ref", StrFolder & GolfCourseUpdateFiles)

@@ -10,7 +10,7 @@ Partial Public Class frmRalvaNia
     ''' </summary>
     Private Const MAXCLUBN As Integer = 2777
 
-    Private Sub btnExportClubData_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnExportClubData_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnExportClubData.MouseUp
 
         Dim ClubID As Integer
         Dim RtnV As Integer
@@ -399,7 +399,7 @@ Partial Public Class frmRalvaNia
 
     End Function
 
-    Private Sub btnNewClubReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewClubReplace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewClubReplace.Click
 
         Cursor = Cursors.WaitCursor  'マウスポインタをビジー時に適用されるマウスポインタに設定する。()
         CiClearDeletedClubData()
@@ -612,7 +612,7 @@ Partial Public Class frmRalvaNia
 
 
 
-    Private Sub btnSetClubDataDeleted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSetClubDataDeleted_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetClubDataDeleted.Click
 
         Try
             If txtClubName.Text.Trim = "" Then
@@ -662,7 +662,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub chkCourseDataLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkCourseDataLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCourseDataLock.Click
         Dim LockStr As String
         Dim DsClubRow As DataRow
 

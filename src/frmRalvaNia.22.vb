@@ -449,7 +449,7 @@ Partial Public Class frmRalvaNia
 		End Try
 	End Function
 	
-	Private Sub btnRateShiftUpDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub btnRateShiftUpDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnRateShiftUp.MouseUp, btnRateShiftDown.MouseUp
 		Dim I As Integer
 		Dim strG As String = ""
 		Dim tmpTextBox4 As TextBoxArrayOnPanel
@@ -536,7 +536,7 @@ Partial Public Class frmRalvaNia
 		End If
 	End Sub
 	
-	Private Sub btnYardShiftUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub btnYardShiftUp_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnYardShiftUp.MouseUp
 		Dim I, J, N, K As Integer
 		
 		If ModifierKeys = Keys.Shift Then
@@ -605,7 +605,7 @@ Partial Public Class frmRalvaNia
 		
 	End Sub
 	
-	Private Sub btnYardShiftDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub btnYardShiftDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnYardShiftDown.MouseUp
 		Dim I, J, N, K As Integer
 		
 		If ModifierKeys = Keys.Shift Then
@@ -670,7 +670,7 @@ Partial Public Class frmRalvaNia
 		
 	End Sub
 	
-	Private Sub btnExchangeGreen_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+	Private Sub btnExchangeGreen_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnExchangeGreen.MouseUp
 		Dim J, N, K As Integer
 		Dim tmpStr As String
 		

@@ -7,11 +7,11 @@ Imports RalvaNia.Module1
 Partial Public Class frmRalvaNia
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtClubFurigana_Click(sender As Object, e As System.EventArgs)
+    Private Sub txtClubFurigana_Click(sender As Object, e As System.EventArgs) Handles txtClubFurigana.Click
         CourceDataChangedFlag = True
     End Sub
 
-    Private Sub btnCourseInfoInputCancel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub btnCourseInfoInputCancel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCourseInfoInputCancel.MouseUp
         If MsgBox("画面で入力中のデータを破棄してもよろしいですか。（登録済みのデータは変更されません。）", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Call CiInitGamen()
         End If
@@ -31,7 +31,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub txtClubName_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub txtClubName_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtClubName.MouseUp
         ' The warning appears only for a course already saved (ID > 0) and not opened read-only.
         If CourseInfoCurrentID > 0 And CiReadNoEdit = False Then
             MsgBox("ゴルフ場名を変更すると、登録済みのゴルフ場名が変更されます。" & vbCrLf & "登録済みのスコアカードのゴルフ場名も変更されます。。")
@@ -168,55 +168,55 @@ Partial Public Class frmRalvaNia
     ''' These handlers highlight the two course names that a combined rating or slope panel covers.
     ''' Leaving the panel restores LightGreen.
     ''' </summary>
-    Private Sub pnlRateC12_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC12_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C12.MouseEnter, pnlRateG2C12.MouseEnter
         txtCourseNameC1.BackColor = Color.LightCyan
         txtCourseNameC2.BackColor = Color.LightCyan
     End Sub
 
-    Private Sub pnlRateC13_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC13_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C13.MouseEnter, pnlRateG2C13.MouseEnter
         txtCourseNameC1.BackColor = Color.LightCyan
         txtCourseNameC3.BackColor = Color.LightCyan
     End Sub
-    Private Sub pnlRateC23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C23.MouseEnter, pnlRateG2C23.MouseEnter
         txtCourseNameC2.BackColor = Color.LightCyan
         txtCourseNameC3.BackColor = Color.LightCyan
     End Sub
 
-    Private Sub pnlRateC12_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC12_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C12.MouseLeave, pnlRateG2C12.MouseLeave
         txtCourseNameC1.BackColor = Color.LightGreen
         txtCourseNameC2.BackColor = Color.LightGreen
     End Sub
-    Private Sub pnlRateC13_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC13_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C13.MouseLeave, pnlRateG2C13.MouseLeave
         txtCourseNameC1.BackColor = Color.LightGreen
         txtCourseNameC3.BackColor = Color.LightGreen
     End Sub
-    Private Sub pnlRateC23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlRateC23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlRateG1C23.MouseLeave, pnlRateG2C23.MouseLeave
         txtCourseNameC2.BackColor = Color.LightGreen
         txtCourseNameC3.BackColor = Color.LightGreen
     End Sub
 
-    Private Sub pnlSlpC12_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC12_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C12.MouseEnter, pnlSlpG2C12.MouseEnter
         txtCourseNameC1.BackColor = Color.LightCyan
         txtCourseNameC2.BackColor = Color.LightCyan
     End Sub
-    Private Sub pnlSlpC13_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC13_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C13.MouseEnter, pnlSlpG2C13.MouseEnter
         txtCourseNameC1.BackColor = Color.LightCyan
         txtCourseNameC3.BackColor = Color.LightCyan
     End Sub
-    Private Sub pnlSlpC23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC23_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C23.MouseEnter, pnlSlpG2C23.MouseEnter
         txtCourseNameC2.BackColor = Color.LightCyan
         txtCourseNameC3.BackColor = Color.LightCyan
     End Sub
 
-    Private Sub pnlSlpC12_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC12_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C12.MouseLeave, pnlSlpG2C12.MouseLeave
         txtCourseNameC1.BackColor = Color.LightGreen
         txtCourseNameC2.BackColor = Color.LightGreen
     End Sub
-    Private Sub pnlSlpC13_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC13_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C13.MouseLeave, pnlSlpG2C13.MouseLeave
         txtCourseNameC1.BackColor = Color.LightGreen
         txtCourseNameC3.BackColor = Color.LightGreen
     End Sub
-    Private Sub pnlSlpC23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlSlpC23_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlSlpG1C23.MouseLeave, pnlSlpG2C23.MouseLeave
         txtCourseNameC2.BackColor = Color.LightGreen
         txtCourseNameC3.BackColor = Color.LightGreen
     End Sub
@@ -277,7 +277,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub rbtnHallGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtnHallGreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn18Hall.Click, rbtn27Hall.Click, rbtn1Green.Click, rbtn2Green.Click
         Call CiSetControl()
     End Sub
     Private Sub AddPlayInfoToCourseInfo(ByVal UpdatedPlayInfoID As Integer)

@@ -312,12 +312,12 @@ Partial Public Class frmRalvaNia
         End Try
 
     End Sub
-    Private Sub rbtn2Green_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn2Green_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn2Green.CheckedChanged
 
         CiCopyLblGreen()
 
     End Sub
-    Private Sub cmbG1G2Name_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbG1G2Name_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbG1Name.Validated, cmbG2Name.Validated
 
         CiCopyLblGreen()
 
@@ -365,7 +365,7 @@ Partial Public Class frmRalvaNia
         txtG2TeeName3.Text = txtTeeName3.Text
 
     End Sub
-    Private Sub Citxt_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Citxt_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCourseNameC1.Validated, txtCourseNameC2.Validated, txtCourseNameC3.Validated, txtTeeName0.Validated, txtTeeName1.Validated, txtTeeName2.Validated, txtTeeName3.Validated
 
         CiCopyTextBoxValue()
 
@@ -374,7 +374,7 @@ Partial Public Class frmRalvaNia
     ''' Appends a reading only once per flagged keystroke. Text assigned before loading completes is
     ''' ignored.
     ''' </summary>
-    Private Sub txtClubName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtClubName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtClubName.TextChanged
 
         Dim OneFurigana As String = ""
 
@@ -391,7 +391,7 @@ Partial Public Class frmRalvaNia
     ''' Space, Backspace, Delete and Enter do not add a reading. Any other key lets the next
     ''' TextChanged append one.
     ''' </summary>
-    Private Sub txtClubName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtClubName_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClubName.KeyDown
 
         If e.KeyCode = Keys.Space Or e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete Or e.KeyCode = Keys.Enter Then
             FuriganaCnvFlag = False

@@ -536,7 +536,7 @@ Partial Public Class frmRalvaNia
 #End Region
 
 #Region "<ClubTab>"
-    Private Sub btnJGA_HP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnJGA_HP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJGA_HP.Click
         Dim clubName As String = Trim(txtClubName.Text)
         Try
             Dim search As String
@@ -559,7 +559,7 @@ Partial Public Class frmRalvaNia
         End Try
     End Sub
 
-    Private Sub btnCiClubHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCiClubHP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCiClubHP.Click
         Call GetCourseVerNo()
         ' Below version 2 a fixed page is opened instead of the club's own address.
         If CourseVerNo < 2 Then
@@ -576,13 +576,13 @@ Partial Public Class frmRalvaNia
     End Sub
 
     Private Sub txtClubHomePage_MouseUp(ByVal sender As Object, _
-                                           ByVal e As System.Windows.Forms.MouseEventArgs)
+                                           ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtClubHomePage.MouseUp
         txtClubHomePage.SelectionStart = 0
         txtClubHomePage.SelectionLength = txtClubHomePage.TextLength()
     End Sub
 
     Private Sub txtClubAddress_MouseUp(ByVal sender As Object, _
-                                           ByVal e As System.Windows.Forms.MouseEventArgs)
+                                           ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtClubAddress.MouseUp
         ' These compare for equality, so Shift or Control must be held alone. With both held, the
         ' postal lookup runs instead.
         If Control.ModifierKeys = Keys.Shift Or _
@@ -627,7 +627,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub txtClubYuubin_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtClubYuubin_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtClubYuubin.KeyUp
         Dim PostNo As String
         PostNo = txtClubYuubin.Text
         PostNo = PostNo.Replace("-", "")

@@ -288,7 +288,7 @@ Partial Public Class frmRalvaNia
 
 
     '///CSVデータを直接スコア打数に変換する
-    Private Sub btnCnvCsvToScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCnvCsvToScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCnvCsvToScore.Click
         Dim CsvLine, CsvArr() As String, SelRow() As DataRow, i As Integer
         Dim CsvFname As String = "", CsvOpenDiaog As New System.Windows.Forms.OpenFileDialog
 
@@ -542,7 +542,7 @@ Partial Public Class frmRalvaNia
         End Try
     End Sub
 
-    Private Sub btnMbAllEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMbAllEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMbAllEntry.Click
         If MsgBox("全員を参加に設定します。" & vbCrLf & " 実行後、右クリックで個別に不参加者を設定できます。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
             Exit Sub
         End If
@@ -565,7 +565,7 @@ Partial Public Class frmRalvaNia
         dvMeibo.RowFilter = TmpFilter : dvMeibo.Sort = TmpSort
     End Sub
 
-    Private Sub btnMbNoEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMbNoEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMbNoEntry.Click
         If MsgBox("全員を不参加に設定します。" & vbCrLf & " 実行後、右クリックで個別に参加者を設定できます。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
             Exit Sub
         End If

@@ -441,7 +441,7 @@ NextStep0:
         End Try
     End Sub
 
-    Private Sub btnMeiboDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMeiboDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeiboDelete.Click
         Try
             Dim CurrentRN, i As Integer
             Dim Msg As String
@@ -577,7 +577,7 @@ NextStep0:
         daPlayinfoA.Update(DsRalvaNia1, "T_PlayInfo")
     End Sub
 
-    Private Sub lblMbPlayerEntryN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblMbPlayerEntryN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblMbPlayerEntryN.Click
         Call ShowTotalEntryN()
     End Sub
 

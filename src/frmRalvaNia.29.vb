@@ -22,7 +22,7 @@ Partial Public Class frmRalvaNia
         lblMbPlayerEntryN.Text = EntryN
 
     End Sub
-    Private Sub rbtnMeiboDgrdAIUEO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtnMeiboDgrdAIUEO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnMeiboDgrdAIUEO.CheckedChanged
         Dim i As Integer
         Dim EntryN As Integer = 0
 
@@ -48,7 +48,7 @@ Partial Public Class frmRalvaNia
         End Try
 
     End Sub
-    Private Sub rbtnMeiboDgrdScore_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtnMeiboDgrdScore_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnMeiboDgrdScore.CheckedChanged
 
         If FormLoadCompleted Then
             Me.Cursor = Cursors.WaitCursor  '砂時計ポインタを表示

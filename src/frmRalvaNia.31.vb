@@ -673,7 +673,7 @@ Partial Public Class frmRalvaNia
     ''' The detail panel is offered only in the address view, so ticking it switches to that view
     ''' before the layout is redone.
     ''' </summary>
-    Private Sub chkMeiboSyousai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkMeiboSyousai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMeiboSyousai.Click
         rbtnMeiboDgrdJyuusyoroku.Checked = True
         Call MbSetControl()
     End Sub

@@ -65,7 +65,7 @@ Partial Public Class frmRalvaNia
 
 #Region "メンバーリストメニュー"
     '編集中元に戻す　メニュー
-    Private Sub btnUnDoGrpEntry_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnUnDoGrpEntry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUnDoGrpEntry.Click
         ' Undo reloads from the T_PlayName rows held in the dataset, so it reverts to whatever
         ' those rows currently hold. The database is not re-read here.
         Dim Resp As MsgBoxResult
@@ -298,7 +298,7 @@ Partial Public Class frmRalvaNia
 #Region "統計関連"
     'データグリッドが押されたときの動作(plyInfo への移動へ）を行う
     'player名を引き渡す必要がある 
-    Private Sub dgrdStatics_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub dgrdStatics_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgrdStatics.MouseDown
         Dim CurrentRow As Integer
         Dim MyGrid As DataGrid
         CurrentRow = -1

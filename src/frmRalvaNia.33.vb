@@ -514,7 +514,7 @@ Partial Public Class frmRalvaNia
     ''' is refreshed, and then handicaps are computed as of the end date. The round radio button is
     ''' selected last.
     ''' </summary>
-    Private Sub btnJGAHdcpUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnJGAHdcpUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJGAHdcpUpdate.Click
         If UserDataMode = 3 Then
             Exit Sub
         End If

@@ -559,7 +559,7 @@ GETOK_GJAH:
         End If
     End Sub
 
-    Private Sub pnlMeiboSyousai_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub pnlMeiboSyousai_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles pnlMeiboSyousai.Enter
         Dim PlayName As String = ""
         Dim NumWk As Integer
 
@@ -580,11 +580,11 @@ GETOK_GJAH:
 
     End Sub
 
-    Private Sub btnMeiboCancel_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnMeiboCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMeiboCancel.Click
         MbInitGamen()
     End Sub
 
-    Private Sub btnMeiboDgrdUpdate_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnMeiboDgrdUpdate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnMeiboDgrdUpdate.Click
         If rbtnMbDgrdYear.Checked Then
             MbSetDgrdKikanStartValue()
         End If
@@ -721,7 +721,7 @@ GETOK_GJAH:
 
     End Sub
 
-    Private Sub btnScChangePlayDate_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnScChangePlayDate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnScChangePlayDate.Click
 
         If MsgBox("新しいラウンドの入力は、「" & CourseInputBtnName & "」ボタンを押して、ゴルフ場名を再選択して下さい。" _
         & vbCrLf & "現在表示されているラウンドのプレイ日を変更しますか？", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
@@ -731,7 +731,7 @@ GETOK_GJAH:
 
     End Sub
 
-    Private Sub chkScPlayerAiueo_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkScPlayerAiueo_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkScPlayerAiueo.CheckedChanged
         ScSetPlayerNameCombo()
     End Sub
 

@@ -191,7 +191,7 @@ Partial Public Class frmRalvaNia
     End Sub
 
 
-    Private Sub btnCmpJyusyou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCmpJyusyou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCmpJyusyou.Click
 
     End Sub
     ' プレイデータ　詳細データなどの登録　　　プレイデータの新規追加、同日付のデータがある場合を含む
@@ -483,7 +483,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub btnNewPlayInfoData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNewPlayInfoData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewPlayInfoData.Click
         Dim MbName() As DataRow
         Dim Buf As String
         Dim MsgStr As String
@@ -737,7 +737,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub btnShowPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnShowPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowPhoto.Click
         Dim newFrm As frmShowPhoto
         Dim CurRow As Integer
         Dim I As Integer

@@ -235,7 +235,7 @@ Partial Public Class frmRalvaNia
     ''' Non-numeric fees count as zero, so 8000, 1500, blank and 500 give 10000. CInt throws if the
     ''' sum or any single value exceeds the Integer range.
     ''' </summary>
-    Private Sub txtTotalPlayFee_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub txtTotalPlayFee_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtTotalPlayFee.MouseUp
         Dim TotalFee As Integer
         TotalFee = 0
 
@@ -362,7 +362,7 @@ Partial Public Class frmRalvaNia
     End Sub
 #End Region
 #Region "プレープランデータの削除"
-    Private Sub btnPlayInfoDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPlayInfoDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPlayInfoDelete.Click
         Dim PlayInfoName As String
         Dim PathString As String
         Dim FileName As String
@@ -636,7 +636,7 @@ Partial Public Class frmRalvaNia
     End Sub
 #End Region
 #Region "入力取り消し"
-    Private Sub btnPlayInfoInputCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPlayInfoInputCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPlayInfoInputCancel.Click
         Dim PlayInfoID As Integer
         Dim Ret As MsgBoxResult
         ' Only unsaved input is dropped, and the first round is then reloaded.

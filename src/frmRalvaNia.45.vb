@@ -60,7 +60,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub btnPlayDataUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlayDataUpdateMain.Click
+    Private Sub btnPlayDataUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlayDataUpdateMain.Click, btnPlayDataUpdate.Click
         Try
             If Trim(txtScClubName.Text) = "" Then
                 lblScWarning.Text = "ゴルフ場名が入力されていません。"

@@ -660,7 +660,7 @@ Partial Public Class frmRalvaNia
         ' Index 1 selects a step of 2.
         cmbStAsgStrkStep.SelectedIndex = 1
     End Sub
-    Private Sub cmbAvgDetail_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbAvgDetail_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAvgDetail.SelectedIndexChanged
         ' The flag is set only by a mouse-down on the combo. Selections made in code, such as
         ' SelectedIndex = 0 while filling, do not trigger a recalculation.
         If StAllowComboChangeEvent Then
@@ -676,7 +676,7 @@ Partial Public Class frmRalvaNia
         pnlStAvrg.Select()
     End Sub
 
-    Private Sub cmbStName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbStName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbStName.SelectedIndexChanged
         If StAllowComboChangeEvent Then
             StShowScore()
             StSetJGAHDCP()
@@ -684,7 +684,7 @@ Partial Public Class frmRalvaNia
         StAllowComboChangeEvent = False
         pnlStAvrg.Select()
     End Sub
-    Private Sub cmbSt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub cmbSt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbStName.MouseDown, cmbAvgDetail.MouseDown
 
         StAllowComboChangeEvent = True
 
@@ -700,7 +700,7 @@ Partial Public Class frmRalvaNia
         End If
         StAllowAsgComboChangeEvent = False
     End Sub
-    Private Sub tpgStatics_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub tpgStatics_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles tpgStatics.Validating
         ' The flags are cleared before saving, so selection changes made while leaving the tab do
         ' not recompute.
         StAllowComboChangeEvent = False
@@ -730,7 +730,7 @@ Partial Public Class frmRalvaNia
         End If
 
     End Sub
-    Private Sub nudStFromYear_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub nudStFromYear_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles nudStFromYear.MouseUp
         ' -1000 is outside every row index, so the draw methods skip reselecting a row.
         StGraphCurrentJx = -1000
         StSetJGAHDCP()

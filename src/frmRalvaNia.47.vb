@@ -70,13 +70,13 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub cmbStName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbStName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStName.Click
         ' -1000 is below every row index the click handlers can set, so changing the player clears
         ' the selected point.
         StGraphCurrentJx = -1000
     End Sub
 
-    Private Sub cmbStClubName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbStClubName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbStClubName.Click
         StGraphCurrentJx = -1000
     End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class frmRalvaNia
     ''' <summary>
     ''' Drawing happens only when both the graph form and the score view are selected.
     ''' </summary>
-    Private Sub pnlStGraph_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub pnlStGraph_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlStGraph.Paint
         If rbtnStGraph.Checked = True And rbtnStScore.Checked = True Then
             StDrawScoreGraph()
         End If
@@ -218,7 +218,7 @@ Partial Public Class frmRalvaNia
         StDrawAnlzScrGraph()
     End Sub
 
-    Private Sub btnStZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStZoomIn.Click
         If chkStDtxZoom.Checked = True Then
             StGraphDtx += 1
         End If
@@ -228,7 +228,7 @@ Partial Public Class frmRalvaNia
         StDrawScoreGraph()
     End Sub
 
-    Private Sub btnStZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStZoomOut.Click
         ' The X scale stops at 1, which keeps the column width used by the click mapping from
         ' reaching zero. The Y test lets its scale fall to -1.
         If chkStDtxZoom.Checked = True AndAlso StGraphDtx > 1 Then
@@ -260,7 +260,7 @@ Partial Public Class frmRalvaNia
         StDrawAvrgGraph()
     End Sub
 
-    Private Sub btnStGraphDtl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStGraphDtl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStGraphDtl.Click
         ' Cycles 0..ScDetailSuu-1 and wraps, e.g. with ScDetailSuu=3 the sequence is 0,1,2,0. With
         ' ScDetailSuu 0 or 1, the index stays at 0.
         If StGraphDetailN >= (ScDetailSuu - 1) Then
@@ -340,7 +340,7 @@ Partial Public Class frmRalvaNia
         StDrawScoreGraph()
     End Sub
 
-    Private Sub pnlStGraph_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pnlStGraph_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlStGraph.MouseDown
         Dim ArcPen As Graphics
         ArcPen = pnlStGraph.CreateGraphics
         Try
@@ -439,7 +439,7 @@ Partial Public Class frmRalvaNia
         End If
     End Sub
 
-    Private Sub chkReverseDateOrder_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub chkReverseDateOrder_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles chkReverseDateOrder.MouseUp
         StShowScore()
     End Sub
 

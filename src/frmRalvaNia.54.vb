@@ -224,6 +224,20 @@ Partial Public Class frmRalvaNia
         dgrdBlankCard.TableStyles.Add(Dgts)
         dgrdBlankCard.DataSource = Tbl
     End Sub
+
+    Private Sub btnOpenBlankCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenBlankCard.Click
+        pnlBlankCard.Visible = True
+        pnlBlankCard.BringToFront()
+    End Sub
+
+    Private Sub btnCloseBlankCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseBlankCard.Click
+        pnlBlankCard.Visible = False
+    End Sub
+
+    Private Sub btnInsatuBlankCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInsatuBlankCard.Click
+        BlankCardInsatuFlag = True
+        InsatuJikkou(False)
+    End Sub
 #End Region
 
 End Class
