@@ -33,7 +33,7 @@ Partial Public Class frmRalvaNia
             If Not IO.Directory.Exists(CompeDirPath) Then
                 CompeDir = IO.Directory.CreateDirectory(CompeDirPath)
                 If IO.File.Exists(CompeSampleMdbStartup) Then
-                    IO.File.Copy(CompeSampleMdbStartup, CompeDirPath & "山田物産-月例コンペ（サンプル）.mdb", True)
+                    IO.File.Copy(CompeSampleMdbStartup, CompeDirPath & "小原商事-月例コンペ（サンプル）.mdb", True)
                 End If
             End If
             BackUpDirName = RalvaNiaStartUpPath & "\TmpBkUpFile\"

@@ -14,7 +14,7 @@ Partial Public Class frmRalvaNia
     Friend WithEvents pnlDB1 As System.Windows.Forms.Panel
     Friend WithEvents pnlDB2 As System.Windows.Forms.Panel
 
-    Private DtlCmbAndName As DetailCmbAndName()
+    Private DtlCmbAndName(7) As DetailCmbAndName
     Private ScDetailSuu As Byte
     Private DbgContValid As Boolean
     Private tblDebug As DataTable       'debug 作業

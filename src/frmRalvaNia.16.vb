@@ -8,7 +8,8 @@ Imports System.IO
 Partial Public Class frmRalvaNia
     Inherits System.Windows.Forms.Form
 
-    Private CourseTables() As String
+    Private CourseTables() As String = {"T_CourseInfo", "T_CourseRate", "T_ClubPar", "T_ClubHDCP", _
+        "T_YardG1T0", "T_YardG1T1", "T_YardG1T2", "T_YardG1T3", "T_YardG2T0", "T_YardG2T1", "T_YardG2T2", "T_YardG2T3"}
     Private Const EndDataName As String = "終了時データ"
     Private DbAnyActionToData As Boolean
 

@@ -11,7 +11,7 @@ Partial Public Class frmRalvaNia
     Dim PlayInfoCurrentID As Integer
     Dim ScCurrentPlayerName As String
     Dim MbColStrt As Integer
-    Dim CoPlayerNames() As String
+    Dim CoPlayerNames(2) As String
 
     Friend WithEvents lblMbPlayerEntryN As System.Windows.Forms.Label
 

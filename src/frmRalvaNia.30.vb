@@ -11,7 +11,8 @@ Partial Public Class frmRalvaNia
 
     Friend WithEvents rbtnMeiboDgrdRound As System.Windows.Forms.RadioButton
 
-    Private MbMapName() As String
+    Private MbMapName() As String = {"<65", "65～", "70～", "75～", "80～", "85～", "90～", "95～", _
+        "100～", "105～", "110～", "115～", "120～", "125～", "130～"}
     Private MbDgrdColumnName() As String
     Private MbScoreMapMin As Integer
     Private MbScoreMapMax As Integer

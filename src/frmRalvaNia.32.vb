@@ -7,7 +7,7 @@ Partial Public Class frmRalvaNia
 
     Private ScorePageFromStatics As Boolean
     Private EnCmbEventFlag As Boolean
-    Private MbMeiboExColName() As String
+    Private MbMeiboExColName() As String = {"Round数", "平均Strk", "BestStrk", "WorstStrk", "BestHalf", "平均Putt"}
     Private StGraphCurrentJx As Integer
 
     Friend WithEvents dvPlayName As System.Data.DataView

@@ -13,7 +13,7 @@ Partial Public Class frmRalvaNia
 
 #End Region
 
-    Dim chkDt() As CheckBoxArrayOnPanel
+    Dim chkDt(7) As CheckBoxArrayOnPanel
     Dim CurScTxt As TextBox
     Private ScReadNoEdit As Boolean
     Private InhPlayDataChangedFlag As Boolean

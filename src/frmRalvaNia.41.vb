@@ -3,8 +3,10 @@ Option Compare Text
 Partial Public Class frmRalvaNia
     Inherits System.Windows.Forms.Form
 
-    Dim ScPeriaClmName() As String
-    Private dvPeriaScore As DataView
+    Dim ScPeriaClmName() As String = {"順位", "氏名", "OUT", "IN", "GROSS", "HDCP", "NET", "メモ", _
+        "BirthDate", "JGAHdcp", "Male", "CmpHdcp", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", _
+        "13", "14", "15", "16", "17", "18", "TOTAL9", "TOTAL6", "TOTAL3", "OutInDif", "GrpNo", "", "PreOrderNo"}
+    Private dvPeriaScore As New DataView
 
     Dim ScColStrt As Integer                  'Dgrd表示開始番号
 

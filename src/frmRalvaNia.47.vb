@@ -26,7 +26,7 @@ Partial Public Class frmRalvaNia
     Dim StGraphX0 As Integer
     Dim StGraphDetailN As Integer
     Dim StAsgDetailN As Integer
-    Dim StGrphScrlStep As Integer
+    Dim StGrphScrlStep As Integer = 10
     Dim StGraphDetectMax As Integer
     Dim StGraphDetectMin As Integer
 

@@ -19,7 +19,7 @@ Partial Public Class frmRalvaNia
     Private ScCurDgrdPlayN As Integer
     Private SoftKeyEnMode As Integer            '0:キーボードなし 1:表示 2:常時表示
     Private btnSoftKB() As Button
-    Private txtDtSum() As TextBoxArrayOnPanel   'ディテール行ごとの集計 3 個
+    Private txtDtSum(7) As TextBoxArrayOnPanel   'ディテール行ごとの集計 3 個
     Private txtDtLbl As TextBoxArrayOnPanel
     Private CoPlayerSelN As Integer
 
@@ -28,7 +28,7 @@ Partial Public Class frmRalvaNia
     Private NewCurCompeName As String = ""
     Private GolfCourseUpdateFiles As String = ""
     Private EndByEndTag As Boolean
-    Private InitTables() As String
+    Private InitTables() As String = {"T_Init"}
     Private FuriganaCnvFlag As Boolean
     Private OldAndNewClubNameArr() As OldAndNewClubName
 

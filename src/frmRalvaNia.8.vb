@@ -10,8 +10,8 @@ Partial Public Class frmRalvaNia
 
     Private MyScreenW As Integer    'Screen 幅
 
-    Private MeiboTables() As String '名簿 TableName
-    Private ScoreTables() As String 'Score tblName
+    Private MeiboTables() As String = {"T_Meibo"} '名簿 TableName
+    Private ScoreTables() As String = {"T_PlayInfo", "T_PlayName", "T_PlaySc", "T_PlayPat", "T_PlayDetail", "T_CompeParam"} 'Score tblName
 
     Friend WithEvents DsRalvaNia1 As dsRalvaNia
     Friend WithEvents cnTmp As System.Data.OleDb.OleDbConnection
