@@ -69,6 +69,7 @@ SkipNextDir:
 
     Private Sub btnEndCompeSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEndCompeSelect.Click
         NewCompeInputStr = txtNewCompeName.Text.Trim
+        CompeDuplicateName = ""
 
         '使用できない記号をチェック
         For i As Integer = 0 To CompeNameCheckChr.Length - 1

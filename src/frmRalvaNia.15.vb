@@ -753,6 +753,7 @@ GetDt_IsNotUp:
                 End If
             End If
             'バックアップスピース　***************************************************************************
+            DbCopyDataToBackup(True, EndDataName)
             'バックアップデータファイルフォルダー内のファイルをリストアップ
 
             Dim UpFile() As String

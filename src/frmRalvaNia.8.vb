@@ -157,12 +157,20 @@ Partial Public Class frmRalvaNia
 
             End If  'UsrDataMode
 
+            '複製を作成：選んだコンペのデータを新しい名称のファイルにコピーして、それを開く
+            If CompeDuplicateName <> "" Then
+                File.Copy(NewUsrDataPath, CompeDirPath & CompeDuplicateName & ".mdb")
+                NewCompeInputStr = CompeDuplicateName
+                NewUsrDataPath = CompeDirPath & NewCompeInputStr & ".mdb"
+            End If
+
             ' An existing competition file is loaded as it is. Otherwise a new one is built
             ' from the empty template CompeInit.mdb.
             If File.Exists(NewUsrDataPath) Then
                 '新しいコンペデータがあればそれをloadする
                 File.Copy(NewUsrDataPath, InitFN, True)
                 FillRalvaNia()
+                If GetCurMbCompeName() <> NewCompeInputStr Then PutCurMbCompeName(NewCompeInputStr)
 
             Else    '新しいコンペデータがない場合の処理
                 ' If the template is missing, it is made from RefRalvaNia.mdb. When leaving a
