@@ -129,13 +129,13 @@ Partial Public Class frmRalvaNia
                             Case 2 '2パット
                                 ScPlayExData(SX("2_Pt")) += 1
                             Case Else 'その他
-                                ScPlayExData(SX("")) += 1
+                                ScPlayExData(SX("=>3Pt")) += 1
                         End Select
                     Else
                         ScPlayExData(SX("ChipIn")) = NG
                         ScPlayExData(SX("1_Pt")) = NG
                         ScPlayExData(SX("2_Pt")) = NG
-                        ScPlayExData(SX("")) = NG
+                        ScPlayExData(SX("=>3Pt")) = NG
                         Exit For
                     End If
                 Next
@@ -156,7 +156,7 @@ Partial Public Class frmRalvaNia
                             Case 1
                                 ScPlayExData(SX("Bogey")) += 1
                             Case 2
-                                ScPlayExData(SX("")) += 1
+                                ScPlayExData(SX("DblBg")) += 1
                             Case 3
                                 ScPlayExData(SX("Tripl")) += 1
                             Case Is > 3
@@ -168,7 +168,7 @@ Partial Public Class frmRalvaNia
                         ScPlayExData(SX("Birdy")) = NG
                         ScPlayExData(SX("Par")) = NG
                         ScPlayExData(SX("Bogey")) = NG
-                        ScPlayExData(SX("")) = NG
+                        ScPlayExData(SX("DblBg")) = NG
                         ScPlayExData(SX("Tripl")) = NG
                         ScPlayExData(SX(">+3")) = NG
                         Exit For 'この人はスコアの入っていないホールがあるため計上なしとする
@@ -258,20 +258,20 @@ Partial Public Class frmRalvaNia
                 Next
 
                 If IsDBNull(ScView("H21")) Then
-                    ScPlayExData(SX("")) = NG
+                    ScPlayExData(SX(cPEX_HDCP)) = NG
                 Else 'プレイの合計を求める前に
                     For HoleSuu = 0 To 17
                         ItemName = "H" & HoleSuu + 1
                         If PeriaParam.HdcpHall(HoleSuu) Then 'もし，当該ホールのハンデが有意なら，.
                             If ParSet(HoleSuu) = NG Then
-                                ScPlayExData(SX("")) = NG
+                                ScPlayExData(SX(cPEX_HDCP)) = NG
                                 Exit For
                             End If
                             If IsNumeric(ScView(ItemName)) Then
                                 StkCut = ScGetStrkCut(ParSet(HoleSuu), PeriaParam.StrkLimit)
-                                ScPlayExData(SX("")) += Math.Min(CType(ScView(ItemName), Integer), StkCut)
+                                ScPlayExData(SX(cPEX_HDCP)) += Math.Min(CType(ScView(ItemName), Integer), StkCut)
                             Else
-                                ScPlayExData(SX("")) = NG
+                                ScPlayExData(SX(cPEX_HDCP)) = NG
                                 Exit For
                             End If
                         End If
