@@ -16,7 +16,10 @@ Public Class StartTests
             Assert.Equal(1, UserDataMode)
             Assert.True(File.Exists(Path.Combine(host.Folder, "RalvaNia.mdb")))
             Assert.Contains("＜小原庄助＞", f.Text)
-            Assert.Contains(host.Messages, Function(m) m.Contains("デモ用のサンプルデータ"))
+            Assert.Contains("デモ用のサンプルデータ", Assert.Single(host.Messages))
+            ' The demo rounds are listed and the newest one is on the card.
+            Assert.Equal(10, f.dvPlayInfo.Count)
+            Assert.Equal(CStr(f.dvPlayInfo(0)("ClubName")), f.txtScClubName.Text)
         End Using
     End Sub
 
