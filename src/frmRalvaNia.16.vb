@@ -468,7 +468,8 @@ Partial Public Class frmRalvaNia
                 If d.IsReady = True And (d.DriveType = IO.DriveType.CDRom Or d.DriveType = IO.DriveType.NoRootDirectory _
                             Or d.DriveType = IO.DriveType.Unknown) = False Then
                     ColonNo = d.Name.IndexOf(":")
-                    If ColonNo > 0 Then
+                    ' Mono lists mount points ("/", "/media/usb") in place of drive letters.
+                    If ColonNo > 0 Or d.Name.StartsWith("/") Then
                         DriveName = d.Name
                         ' Option Compare Text makes this test case-insensitive, so the system
                         ' drive is skipped whether it reports "C:\" or "c:\".
@@ -530,6 +531,8 @@ Partial Public Class frmRalvaNia
                 Exit Sub
             End If
             ColonNo = strDriveName.IndexOf(":")
+            ' A mount point (Mono) is the text before "（".
+            If strDriveName.StartsWith("/") Then ColonNo = strDriveName.IndexOf("（")
             ' ColonNo must be above zero, so a drive letter has to come before the colon.
             If ColonNo > 0 Then
                 DriveName = strDriveName.Substring(0, ColonNo)      '保存先のドライブ
@@ -555,12 +558,12 @@ Partial Public Class frmRalvaNia
                 End If
             End If
 
-            Dim sIndex As Integer = RalvaNiaStartUpPath.LastIndexOf("\")
+            Dim sIndex As Integer = RalvaNiaStartUpPath.LastIndexOfAny("\/".ToCharArray)
             StartFolder = RalvaNiaStartUpPath.Substring(1 + sIndex)
             ' Example: with RalvaNiaStartUpPath "C:\RalvaNia" and drive "E", the target is
             ' "E:\RalvaNia_V920\". The trailing backslash is required because BackUpAllData appends
             ' file names directly.
-            DestFolder = DriveName & ":\" & StartFolder & "_V" & "9.2.0".Replace(".", "") & "\"
+            DestFolder = If(DriveName.StartsWith("/"), DriveName.TrimEnd("/"c) & "/", DriveName & ":\") & StartFolder & "_V" & "9.2.0".Replace(".", "") & "\"
 
             BackUpAllData(DestFolder)
             Exit Sub
