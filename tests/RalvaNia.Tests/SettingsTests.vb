@@ -97,12 +97,13 @@ Public Class SettingsTests
             host.Answer(DialogResult.OK)
             f.btnIniCancel.PerformClick()
             Assert.Equal("", f.txtIniDetailName5.Text)
-            LeaveSettings(host, f, DialogResult.OK)
+            LeaveSettings(host, f)
             Assert.DoesNotContain("設定を変更します。", host.Messages)
 
             f.tabRalvaNia.SelectedTab = f.tpgInit
             TypeInto(f.txtIniDetailName6, "Sand")
             LeaveSettings(host, f, DialogResult.Cancel, DialogResult.OK)
+            Console.WriteLine("MSGS: " & String.Join(" | ", host.Messages))
             Assert.Contains("設定を変更します。", host.Messages)
             Assert.Equal("", StoredInit(f, "DetailName6"))
             f.tabRalvaNia.SelectedTab = f.tpgInit
