@@ -64,12 +64,12 @@ Module Module1
     Public MembersColParam() As DgrdColToPrint
     Public MembersCsvHeaderStr As String = ""
 
-    Public CompeMembersColName() As String = {"Name", "Furigana", "Male", "BirthDate", "JGAHdcp", "CmpHdcp", _
-        "OldHdcp", "YuubinNo", "Address", "HomeTel", "WorkTel", "MobTel", "Fax", "Company", _
-        "WebMail", "MobMail", "Note", "PlayDate", "MeiboOpt2", "MeiboOpt3"}
-    Public CompeMembersHeaderName() As String = {"氏名", "フリガナ", "性別", "生年月日", "JGAHDCP", "コンペHDCP", _
-        "旧HDCP", "郵便番号", "住所", "自宅電話", "勤務先電話", "携帯電話", "FAX", "会社名", _
-        "メール", "携帯メール", "備考", "最終プレイ日", "オプション2", "オプション3"}
+    Public CompeMembersColName() As String = {"Name", "Furigana", "MeiboOpt5", "MeiboOpt3", "MeiboOpt4", "MeiboOpt2", _
+        "BirthDate", "JGAHdcp", "CmpHdcp", "MobTel", "HomeTel", "WorkTel", "MobMail", "YuubinNo", _
+        "Address", "Company", "Fax", "Note", "MeiboOpt6", "MeiboOpt7"}
+    Public CompeMembersHeaderName() As String = {"氏名", "フリガナ", "性別", "スタート", "時刻", "組", _
+        "生年月日", "JGAHDCP", "コンペHDCP", "携帯電話", "自宅電話", "勤務先電話", "携帯メール", "郵便番号", _
+        "住所", "会社名", "FAX", "備考", "不参加", "リーダー"}
 
     Public Structure PeriaParamType
         Dim CompeName As String

@@ -305,7 +305,7 @@ Partial Public Class frmRalvaNia
             ' With more than one name row for the current play, scores already exist and the user
             ' must confirm the overwrite.
             SelRow = DsRalvaNia1.T_PlayName.Select("PlayInfoID = '" & PlayInfoCurrentID & "'")
-            If SelRow.Length < 0 Then
+            If SelRow.Length < 1 Then
                 MsgBox("ゴルフ場を設定して下さい。")
                 Exit Sub
             ElseIf SelRow.Length > 1 Then

@@ -638,7 +638,7 @@ Partial Public Class frmRalvaNia
                 pnlMeiboDgrd.Top = pnlMeiboName.Top - 1
                 pnlTourokuMemberN.Visible = False  'メンバー 全員指定 登録取消ボタン '130609 Add
             End If
-            btnUnDoGrpEntry.Visible = False
+            If Module1.UserDataMode <> Module1.UserMode.GOLFCOMPE Then btnUnDoGrpEntry.Visible = False
         End If
         ' Sizes come from the final Top values, so this must stay after all the placement above.
         Me.pnlMeiboDgrd.Height = Me.tpgMeibo.Height - pnlMeiboDgrd.Top - 5

@@ -214,9 +214,8 @@ Partial Public Class frmRalvaNia
             MName = DsRalvaNia1.T_Meibo(MNameIX)("Name")
             ' The [COMPE] row is not skipped here, so it also gets a T_PlayName row for this play.
             Stx = DsRalvaNia1.T_PlayName.Select("(PlayInfoID = '" & PlayInfoCurrentID & "') And (Name = '" & Replace(MName, "'", "''") & "') ", "")
-            ' Stx.Length <> 1 is also true when two or more rows already match the name, so each
-            ' call then adds one more row for it. Only exactly one match is left alone.
-            If Stx.Length <> 1 Then
+            ' A row is added only when none matches the name yet.
+            If Stx.Length = 0 Then
                 '同姓同名の人が居る場合は悲しいが無視する。
                 If DsRalvaNia1.T_PlayName.Count > 0 Then
                     ' New IDs are Max(ID)+1 over all plays, not per play. Each added row is

@@ -162,6 +162,8 @@ Partial Public Class frmRalvaNia
             End Select
             DsRalvaNia1.Tables("T_PeriaScore").Rows.Add(RowHc)
 
+            ' ループ内の ScPlayInfoUpdate が並べ替えを解除するため、先に解除して行の位置を保つ
+            dvPlayName.Sort = ""
             For i = 0 To dvPlayName.Count - 1
                 PeriaScrNG = True
 
