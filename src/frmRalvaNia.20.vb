@@ -133,7 +133,7 @@ Partial Public Class frmRalvaNia
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnImportClubData_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnImportClubData.MouseUp
+    Private Sub btnImportClubData_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnImportClubData.MouseUp, btnImportFromExport.MouseUp, btnImportAllCourse.MouseUp
         Dim SendImp_filename As String = ""
         Dim Msg1 As String = ""
         Dim Dir1 As String

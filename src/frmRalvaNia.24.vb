@@ -67,12 +67,12 @@ Partial Public Class frmRalvaNia
         If txt Is txtParC3(0) Then 'Front out
             txtParC2(8).Select()
         ElseIf txt Is txtParC2(0) Then
-            txtHdcpC1(8).Select()
-        ElseIf txt Is txtParC3(0) Then
+            txtParC1(8).Select()
+        ElseIf txt Is txtHdcpC3(0) Then
             txtHdcpC2(8).Select()
         ElseIf txt Is txtHdcpC2(0) Then
             txtHdcpC1(8).Select()
-            'No case for HDCPC3(0), ParC1(0), HDCPC1(0)
+            'No case for ParC1(0), HDCPC1(0)
         ElseIf txt Is txtParC1(0) Or txt Is txtHdcpC1(0) Then
             Exit Sub
         Else

@@ -461,6 +461,7 @@ Partial Public Class frmRalvaNia
         Dim LineString As String
         Dim found As Boolean
         Dim WorkPosNum As String
+        Dim Reader As System.IO.StreamReader = Nothing
 
         CnvPostNumToAdx = ""
         Try
@@ -472,11 +473,11 @@ Partial Public Class frmRalvaNia
             Me.Cursor = Cursors.WaitCursor
             found = False
 
-            ' File number 1 is fixed, so another open file using number 1 elsewhere would clash
-            ' with this one.
-            FileOpen(1, InputFileName, OpenMode.Input)
-            Do Until EOF(1)
-                LineString = LineInput(1)
+            ' KEN_ALL.CSV is Shift_JIS (code page 932), as FileOpen reads it on Japanese Windows;
+            ' Mono's FileOpen reads UTF-8, so the code page is named here.
+            Reader = New System.IO.StreamReader(InputFileName, System.Text.Encoding.GetEncoding(932))
+            Do Until Reader.EndOfStream
+                LineString = Reader.ReadLine()
                 ' Split is on plain commas and quotes are removed afterwards. Field 2 is the
                 ' postal code, and the first matching line wins.
                 tmpArr = Split(LineString, ",")
@@ -497,7 +498,7 @@ Partial Public Class frmRalvaNia
             MsgBox("住所変換エラー", , Err.Description)
             CnvPostNumToAdx = ""
         Finally
-            FileClose(1)
+            If Reader IsNot Nothing Then Reader.Close()
             Me.Cursor = Cursors.Default
 
         End Try
