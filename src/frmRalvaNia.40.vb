@@ -11,7 +11,7 @@ Partial Public Class frmRalvaNia
 #Region " Module Level Area "
 
     Private Const NG As Int32 = -999 '集計から除外するためのデータ
-    Private ScPlayExName() As String = {"FwyKp", "OB", "GBnkr", "Pnlty", "Trble", "Dtl5", "Dtl6", "Dtl7", _
+    Private ScPlayExName() As String = {"FwyKp", "OB", "GBnkr", "SndSv", "Pnlty", "Trble", "Dtl6", "Dtl7", _
         "Out", "In", "Total", "CTotal", "ParOn", "BogOn", "Recvr", "Albts", "Eagle", "Birdy", "Par", "Bogey", _
         "DblBg", "Tripl", ">+3", "Par3H", "Par4H", "Par5H", "Putt", "Pt_Out", "Pt_In", "ChipIn", "1_Pt", "2_Pt", _
         "=>3Pt", cPEX_HDCP, "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", _

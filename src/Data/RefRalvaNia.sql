@@ -6,8 +6,8 @@ INSERT INTO T_Init (ID, PlayDetail, DetailName0, DetailName1, DetailName2, Detai
     ColorAlbtrs, ColorEagle, ColorBirdie, ColorPar, ColorBogey, ColorDblBgy, ColorTrplBgy, ColorOthers,
     Kenmei0, Kenmei1, Kenmei2, Kenmei3, Kenmei4, Kenmei5, Kenmei6, Kenmei7, Kenmei8, Kenmei9,
     CourseHP, JGAHP, MUN, DbVerNo)
-VALUES (1, 1, 'FwyKp', 'OB', 'GBnkr', 'Pnlty', 'Trble', '', '', '',
-    'フェアウェイキープ', 'ＯＢ', 'ガードバンカー', 'ペナルティー', 'トラブル', '', '', '',
+VALUES (1, 1, 'FwyKp', 'OB', 'GBnkr', 'SndSv', 'Pnlty', 'Trble', '', '',
+    'フェアウェイキープ', 'ＯＢ', 'ガードバンカー', 'サンドセーブ', 'ペナルティー', 'トラブル', '', '',
     'A', 'B', 'Korai', 'Bent', 'Back', 'Regular', 'Front', 'Ladies',
     71, 70, 69, 68,
     -256, -16181, -65536, -23296, -2894893, -16776961, -8388480, -16777216,
