@@ -545,7 +545,7 @@ Partial Public Class frmRalvaNia
 
     End Sub
 
-    Private Sub btnUpdateStDgrd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnUpdateStDgrd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnUpdateStDgrd.Click, rbtnStToday.Click, rbtnStOneYear.Click
         StGraphCurrentJx = -1000
         StSetJGAHDCP()
         StShowScore()

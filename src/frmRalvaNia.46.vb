@@ -676,7 +676,7 @@ Partial Public Class frmRalvaNia
         pnlStAvrg.Select()
     End Sub
 
-    Private Sub cmbStName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbStName.SelectedIndexChanged
+    Private Sub cmbStName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbStName.SelectedIndexChanged, cmbStClubName.SelectedIndexChanged, cmbStRoundAvrg.SelectedIndexChanged
         If StAllowComboChangeEvent Then
             StShowScore()
             StSetJGAHDCP()
@@ -684,7 +684,7 @@ Partial Public Class frmRalvaNia
         StAllowComboChangeEvent = False
         pnlStAvrg.Select()
     End Sub
-    Private Sub cmbSt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbStName.MouseDown, cmbAvgDetail.MouseDown
+    Private Sub cmbSt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cmbStName.MouseDown, cmbAvgDetail.MouseDown, cmbStClubName.MouseDown, cmbStRoundAvrg.MouseDown
 
         StAllowComboChangeEvent = True
 

@@ -88,7 +88,7 @@ Partial Public Class frmRalvaNia
         StGraphCurrentJx = -1000
     End Sub
 
-    Private Sub rbtnSt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnStAvrg.Click, rbtnStScore.Click, rbtnStAnalize.Click
+    Private Sub rbtnSt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtnStAvrg.Click, rbtnStScore.Click, rbtnStAnalize.Click, rbtnStHyou.Click, rbtnStGraph.Click, rbtnStKikan.Click, rbtnStKijitu.Click
         StInitControlAndData()
         StShowScore()
     End Sub

@@ -126,10 +126,10 @@ Partial Public Class frmRalvaNia
         Dim PageRowst As Integer, PageRowed As Integer
 
         Try
-            ' Inch with a scale of 0.01 matches the hundredths-of-an-inch units of MarginBounds
-            ' and the margins set above.
-            Gro.PageUnit = GraphicsUnit.Inch
-            Gro.PageScale = 0.01
+            ' Display is a printer's hundredth of an inch, the unit of MarginBounds and of the
+            ' margins set above; Mono's libgdiplus ignores a PageScale when it draws lines and boxes.
+            Gro.PageUnit = GraphicsUnit.Display
+            Gro.PageScale = 1
             Dim ox As Integer = dgrdToPrint.Width
             Dim oy As Integer = dgrdToPrint.Height
             ' The grid is enlarged for a moment so that VisibleColumnCount and VisibleRowCount
