@@ -103,6 +103,9 @@ Partial Public Class frmRalvaNia
             If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 pvw.Left = 0 : pvw.Top = 0 : pvw.Width = MyScreenW : pvw.Height = MyScreenH
                 pvw.PrintPreviewControl.Zoom = 1.0#
+                ' Mono's print dialog leaves a printing controller on the document, which the preview
+                ' would print through to the printer instead of drawing its pages.
+                docshito.PrintController = New Printing.StandardPrintController
                 pvw.ShowDialog()
             End If
         Catch ex As Exception

@@ -45,29 +45,36 @@ Public Class StatisticsTests
         f.btnUpdateStDgrd.PerformClick()
     End Sub
 
-    ' Prints through the button and returns the preview's pages; the print dialog gets OK.
-    Private Shared Function Preview(ByVal host As AppHost, ByVal b As Button) As List(Of Bitmap)
-        Dim pages As New List(Of Bitmap)
+    ' Prints through the button, OK in the print dialog, and returns the preview as shown.
+    Private Shared Function Preview(ByVal host As AppHost, ByVal b As Button) As Bitmap
+        Dim shown As Bitmap = Nothing
+        Dim ok As Action(Of Form) =
+            Sub(d)
+                Dim all = Function(c As Control) c.Controls.Cast(Of Control)
+                Dim found = all(d).SelectMany(Function(c) all(c).Concat({c})).OfType(Of Button).First(Function(x) x.Text = "OK")
+                found.PerformClick()
+            End Sub
         Dim pv As Action(Of Form) =
             Sub(d)
-                Dim doc = CType(d, PrintPreviewDialog).Document
-                Dim c As New PreviewPrintController
-                doc.PrintController = c
-                doc.Print()
-                pages.AddRange(c.GetPreviewPageInfo().Select(Function(p) CType(p.Image, Bitmap)))
+                Dim c = CType(d, PrintPreviewDialog).PrintPreviewControl
+                shown = New Bitmap(c.Width, c.Height)
+                c.DrawToBitmap(shown, New Rectangle(0, 0, c.Width, c.Height))
                 d.Close()
             End Sub
-        host.Answer(DialogResult.OK, CType(Sub(d As Form) d.DialogResult = DialogResult.OK, Action(Of Form)), pv)
+        host.Answer(DialogResult.OK, ok, pv)
         Mouse(b, "Up", MouseButtons.Left)
-        Return pages
+        Return shown
     End Function
 
-    ' Dark pixels in a band of a page, a sign that something is printed there.
-    Private Shared Function Ink(ByVal page As Bitmap, ByVal top As Integer, ByVal bottom As Integer) As Integer
-        Dim n As Integer
-        For y = top To bottom Step 2
-            For x = 0 To page.Width - 1 Step 2
-                If page.GetPixel(x, y).GetBrightness < 0.5 Then n += 1
+    ' Dark pixels in a band of the previewed page, counted from the page's top, a sign that
+    ' something is printed there. The page is the white sheet on the grey preview.
+    Private Shared Function Ink(ByVal shown As Bitmap, ByVal top As Integer, ByVal bottom As Integer) As Integer
+        Dim y0 = shown.Height \ 2, left = 0, pageTop = 0, n = 0
+        While shown.GetPixel(left, y0).GetBrightness < 0.9 : left += 1 : End While
+        While shown.GetPixel(left + 5, pageTop).GetBrightness < 0.9 : pageTop += 1 : End While
+        For y = pageTop + top To Math.Min(pageTop + bottom, shown.Height - 1)
+            For x = left To shown.Width - 1
+                If shown.GetPixel(x, y).GetBrightness < 0.4 Then n += 1
             Next
         Next
         Return n
@@ -113,9 +120,16 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
-    Public Sub AGraphColumnOpensItsRoundAndAPageFurtherOpensTheNextRounds()
+    Public Sub AGridRowOrGraphColumnOpensItsRoundAndAPageFurtherOpensTheNextRounds()
         Using host As New AppHost
             Dim f = StartOnStatistics(host)
+            f.rbtnStHyou.PerformClick()
+            Dim cell = f.dgrdStatics.GetCellBounds(1, 1)
+            Mouse(f.dgrdStatics, "Down", MouseButtons.Left, cell.X + 2, cell.Y + 2)
+            Assert.Same(f.tpgScore, f.tabRalvaNia.SelectedTab)
+            Assert.Equal(New Date(2026, 10, 31), f.dtpScDate.Value.Date)
+            f.btnReturnOrgPage.PerformClick()
+            f.rbtnStGraph.PerformClick()
             Dim dtx = CInt(Field(f, "StGraphDtx"))
             f.btnStZoomIn.PerformClick()
             Assert.Equal(dtx + 1, CInt(Field(f, "StGraphDtx")))
@@ -192,19 +206,18 @@ Public Class StatisticsTests
             Dim f = StartOnStatistics(host)
             f.rbtnStHyou.PerformClick()
             f.rbtnStAvrg.PerformClick()
-            Dim pages = Preview(host, f.btnStInsatuAll)
+            Dim shown = Preview(host, f.btnStInsatuAll)
             Assert.Contains(host.Messages, Function(m) m.StartsWith("表データの印刷を開始します。"))
             Assert.DoesNotContain("", host.Messages)
-            Assert.NotEmpty(pages)
             ' The margin is 20 mm (79 hundredths of an inch); the title comes first, then the rows.
-            Assert.True(Ink(pages(0), 79, 95) > 50)
-            Assert.True(Ink(pages(0), 120, 400) > 500)
+            Assert.True(Ink(shown, 79, 95) > 50)
+            Assert.True(Ink(shown, 120, 400) > 500)
 
             f.tabRalvaNia.SelectedTab = f.tpgMeibo
             Application.DoEvents()
-            pages = Preview(host, f.btnMbInsatuMenber)
+            shown = Preview(host, f.btnMbInsatuMenber)
             Assert.DoesNotContain("", host.Messages)
-            Assert.True(Ink(pages(0), 120, 200) > 100)
+            Assert.True(Ink(shown, 120, 200) > 100)
         End Using
     End Sub
 
