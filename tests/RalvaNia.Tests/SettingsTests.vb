@@ -67,14 +67,14 @@ Public Class SettingsTests
     Public Sub ChangedSettingsAreSavedOnLeavingTheTabUsedByTheOtherTabsAndShownAfterARestart()
         Using host As New AppHost
             Dim f = OpenSettings(host)
-            TypeInto(f.txtIniDetailName5, "ChipI")
-            f.cmbIniDetailN.Text = "6"
+            TypeInto(f.txtIniDetailName6, "ChipI")
+            f.cmbIniDetailN.Text = "7"
             TypeInto(f.txtIniKenmei9, "北海道")
             PickColour(host, f.lblAlbtrs, Drawing.Color.Green)
             LeaveSettings(host, f, DialogResult.OK, DialogResult.OK)
             Assert.Contains("設定を変更します。", host.Messages)
             Assert.Same(f.tpgScore, f.tabRalvaNia.SelectedTab)
-            Assert.Contains(f.pnlDt5.Controls.OfType(Of TextBox), Function(t) t.Text = "ChipI")
+            Assert.Contains(f.pnlDt6.Controls.OfType(Of TextBox), Function(t) t.Text = "ChipI")
             Assert.Equal(Drawing.Color.Green.ToArgb.ToString, StoredInit(f, "ColorAlbtrs"))
             f.tabRalvaNia.SelectedTab = f.tpgCourse
             Assert.Equal("北海道", f.cmbClubKensakuKen.Items(9))
@@ -83,8 +83,8 @@ Public Class SettingsTests
             host.Answer(DialogResult.No)        ' stay on the demo data
             Dim g = host.Start()
             g.tabRalvaNia.SelectedTab = g.tpgInit
-            Assert.Equal("ChipI", g.txtIniDetailName5.Text)
-            Assert.Equal("6", g.cmbIniDetailN.Text)
+            Assert.Equal("ChipI", g.txtIniDetailName6.Text)
+            Assert.Equal("7", g.cmbIniDetailN.Text)
             Assert.Equal(Drawing.Color.Green.ToArgb, g.lblAlbtrs.BackColor.ToArgb)
         End Using
     End Sub
@@ -93,21 +93,21 @@ Public Class SettingsTests
     Public Sub CancelReloadsTheStoredSettingsAndADeclinedSaveStoresNothing()
         Using host As New AppHost
             Dim f = OpenSettings(host)
-            TypeInto(f.txtIniDetailName5, "ChipI")
+            TypeInto(f.txtIniDetailName6, "ChipI")
             host.Answer(DialogResult.OK)
             f.btnIniCancel.PerformClick()
-            Assert.Equal("", f.txtIniDetailName5.Text)
+            Assert.Equal("", f.txtIniDetailName6.Text)
             LeaveSettings(host, f)
             Assert.DoesNotContain("設定を変更します。", host.Messages)
 
             f.tabRalvaNia.SelectedTab = f.tpgInit
-            TypeInto(f.txtIniDetailName6, "Sand")
+            TypeInto(f.txtIniDetailName7, "Sand")
             LeaveSettings(host, f, DialogResult.Cancel, DialogResult.OK)
             Console.WriteLine("MSGS: " & String.Join(" | ", host.Messages))
             Assert.Contains("設定を変更します。", host.Messages)
-            Assert.Equal("", StoredInit(f, "DetailName6"))
+            Assert.Equal("", StoredInit(f, "DetailName7"))
             f.tabRalvaNia.SelectedTab = f.tpgInit
-            Assert.Equal("", f.txtIniDetailName6.Text)
+            Assert.Equal("", f.txtIniDetailName7.Text)
         End Using
     End Sub
 
