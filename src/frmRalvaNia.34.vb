@@ -68,8 +68,14 @@ Partial Public Class frmRalvaNia
             '名簿レコードのインデックスを取得
             MeiboDR = DsRalvaNia1.T_Meibo.Select("Name = '" & Replace(PlayerName, "'", "''") & "'")
 
+            ' A player with no member row gets NG and nothing is stored, as in GetJGAHdcp.
+            If MeiboDR.Length <= 0 Then
+                Tmp_GetJGAHdcp = NG
+                Exit Function
+            End If
+
             '10ラウンド以上なければ計算せず終わる
-            If T_PlayNameDR.Length < 10 Or MeiboDR.Length <= 0 Then
+            If T_PlayNameDR.Length < 10 Then
 
                 MeiboDR(0).Item("JGAHdcp") = System.DBNull.Value
                 daMeiboA.Update(DsRalvaNia1, "T_Meibo")

@@ -188,6 +188,10 @@ Partial Public Class frmRalvaNia
         Else
             txtPlaySlopeRate.Text = ""
         End If
+        ' A rating not yet in the course data is typed here and saved to it (lblJGARateMemo_Click).
+        Dim RateInput As Boolean = txtScPlayCourseRate.Text = "" Or txtPlaySlopeRate.Text = ""
+        txtScPlayCourseRate.ReadOnly = Not RateInput : txtPlaySlopeRate.ReadOnly = Not RateInput
+        lblJGARateMemo.Visible = RateInput : btnScJGA_HP.Visible = RateInput : btnScSaveJGARate.Visible = RateInput
 
         If DsRalvaNia1.T_Init.Rows(0).Item("PlayDetail") Then
             For i = 0 To 17

@@ -28,6 +28,8 @@ Partial Public Class frmRalvaNia
         ElseIf IsDigitKey(e) And txt.Text <> "1" Then
             ScSelectNextScBox(txt)
         End If
+        ' An emptied box takes back the colour of a box with no score.
+        If txt.Text = "" Then txt.BackColor = Color.LightGreen
         '合計と色
         ScGetTotal()
         SetSoftKbCurValue()
@@ -139,6 +141,10 @@ Partial Public Class frmRalvaNia
         If CurScTxt IsNot txt Then
             CurScTxt.SelectionStart = 0
             CurScTxt.SelectionLength = CurScTxt.TextLength
+        Else
+            ' The pressed key had the focus; taking it back runs Enter, which selects all. A
+            ' waiting 1 keeps the caret after it.
+            CurScTxt.SelectionStart = CurScTxt.TextLength
         End If
         SetSoftKbCurValue()
     End Sub
@@ -226,6 +232,8 @@ Partial Public Class frmRalvaNia
     End Sub
 
     Private Sub btnOpenBlankCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenBlankCard.Click
+        ' Over the score list: the designer's place lies below a page laid out larger than designed.
+        pnlBlankCard.Top = pnlScDgrdCtrl.Top
         pnlBlankCard.Visible = True
         pnlBlankCard.BringToFront()
     End Sub
