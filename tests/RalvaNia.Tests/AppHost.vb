@@ -70,6 +70,18 @@ Public Class AppHost
         Return f
     End Function
 
+    '''<summary>The owner "Yamada" registered at the second start, on the demo data of the first.</summary>
+    Public Function StartAsOwner() As frmRalvaNia
+        File.Copy(Path.Combine(Folder, "SampleRalvaNia.mdb"), Path.Combine(Folder, "RalvaNia.mdb"))
+        Answer(DialogResult.Yes, New Action(Of Form)(Sub(d)
+                                                        Dim dia = CType(d, frmUserNameDia)
+                                                        dia.txtMunInput1.Text = "Yamada"
+                                                        dia.txtMunInput2.Text = "ﾔﾏﾀﾞ"
+                                                        dia.btnUserNameGo.PerformClick()
+                                                    End Sub), DialogResult.OK)
+        Return Start()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Stop()
         ' Closed dialogs are disposed here: Mono's finalizer of a form with an owner fails.

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports RalvaNia
 
 ' Ci1–Ci6: the course tab, driven through frmRalvaNia's controls on the data files of the build.
@@ -7,40 +6,13 @@ Public Class CourseTests
 
     ' The owner "Yamada" registered at the second start (S2): empty private data.
     Private Shared Function StartAsOwner(ByVal host As AppHost) As frmRalvaNia
-        File.Copy(Path.Combine(host.Folder, "SampleRalvaNia.mdb"), Path.Combine(host.Folder, "RalvaNia.mdb"))
-        Dim nameDialog As Action(Of Form) =
-            Sub(d)
-                CType(d, frmUserNameDia).txtMunInput1.Text = "Yamada"
-                CType(d, frmUserNameDia).txtMunInput2.Text = "ﾔﾏﾀﾞ"
-                CType(d, frmUserNameDia).btnUserNameGo.PerformClick()
-            End Sub
-        host.Answer(DialogResult.Yes, nameDialog, DialogResult.OK)
-        Dim f = host.Start()
+        Dim f = host.StartAsOwner()
         f.tabRalvaNia.SelectedTab = f.tpgCourse
         Return f
     End Function
 
-    ' A user's mouse or key on a control: its protected On... method raises the event.
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {If(e, EventArgs.Empty)})
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub MouseUp(ByVal c As Control, Optional ByVal y As Integer = 2, Optional ByVal b As MouseButtons = MouseButtons.Left)
         Raise(c, "OnMouseUp", New MouseEventArgs(b, 1, 2, y, 0))
-    End Sub
-
-    ' Holds Shift or Ctrl down in Mono's X11 keyboard state while the user clicks.
-    Private Shared Sub Hold(ByVal k As Keys, ByVal act As Action)
-        Dim kb = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Dim state = CType(kb.GetType.GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(kb), Byte())
-        Dim vk = If(k = Keys.Shift, &H10, &H11)
-        state(vk) = &H80
-        Try
-            act()
-        Finally
-            state(vk) = 0
-        End Try
     End Sub
 
     ' A box by its Tag: par 0–26 and HDCP 27–53 (HoleBox), yards 0–107, score 0–17.

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports RalvaNia
 
 ' Mb1–Mb6, Cm1–Cm3 and Sc12: the members tab and competition jobs, through frmRalvaNia's controls.
@@ -26,22 +25,8 @@ Public Class MemberTests
         Return host.Start()
     End Function
 
-    ' A mouse click on a grid row, as the user makes it.
-    Private Shared Sub ClickCell(ByVal g As DataGrid, ByVal row As Integer, ByVal col As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left)
-        Dim r = g.GetCellBounds(row, col)
-        Dim e As New MouseEventArgs(button, 1, r.Left + 3, r.Top + r.Height \ 2, 0)
-        Raise(g, "MouseDown", e)
-        Raise(g, "MouseUp", e)
-        Application.DoEvents()
-    End Sub
-
-    ' Raises a control's event as the user's mouse or keys would (Click, KeyDown, Validated...).
-    Private Shared Sub Raise(ByVal c As Control, ByVal ev As String, Optional ByVal e As EventArgs = Nothing)
-        GetType(Control).GetMethod("On" & ev, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
-    End Sub
-
     Private Shared Sub Click(ByVal c As Control)
-        Raise(c, "Click")
+        Raise(c, "OnClick")
     End Sub
 
     Private Shared Function Row(ByVal f As frmRalvaNia, ByVal name As String) As Integer
@@ -54,13 +39,6 @@ Public Class MemberTests
     Private Shared Function Member(ByVal f As frmRalvaNia, ByVal name As String) As DataRow
         Return f.DsRalvaNia1.T_Meibo.Select("Name = '" & name & "'").FirstOrDefault
     End Function
-
-    ' Shift held down, as Mono's keyboard state records it.
-    Private Shared Sub Shift(ByVal down As Boolean)
-        Dim kb = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Dim keys = CType(kb.GetType.GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(kb), Byte())
-        keys(&H10) = If(down, CByte(&H80), CByte(0))
-    End Sub
 
     <Fact>
     Public Sub Mb1_AMemberIsAddedOpenedAndRenamedIntoTheScoresAndKeptAfterARestart()
@@ -118,12 +96,7 @@ Public Class MemberTests
             Assert.Equal(4, f.DsRalvaNia1.T_PlayName.Select("Name = '鈴木　健二_'").Length)
 
             host.Answer(DialogResult.Yes)
-            Shift(True)
-            Try
-                f.btnMeiboDelete.PerformClick()
-            Finally
-                Shift(False)
-            End Try
+            Hold(Keys.Shift, Sub() f.btnMeiboDelete.PerformClick())
             Assert.Contains("一時登録者全員をメンバー登録から削除します。 よろしいですか？", host.Messages)
             Assert.Equal({SAMPLE_DATA_NAME, "田中　一郎", "山本　恵子", "高橋　誠"}, f.DsRalvaNia1.T_Meibo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Name"))))
         End Using
@@ -185,7 +158,7 @@ Public Class MemberTests
             Assert.Equal("高橋　誠", f.dvMeibo(0)("Name"))
 
             f.rbtnMbDgrdYear.Checked = True
-            Raise(f.rbtnMbDgrdYear, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+            Raise(f.rbtnMbDgrdYear, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
             f.nudMbDgrdYear.Value = 1
             f.btnMeiboDgrdUpdate.PerformClick()
             Assert.Equal({2, 84}, {takahashi("Round数"), takahashi("BestStrk")})
@@ -229,23 +202,23 @@ Public Class MemberTests
         Using host As New AppHost
             File.WriteAllText(Path.Combine(host.Folder, "KEN_ALL.CSV"), "13101,""100  "",""1000001"",""ﾄｳｷｮｳﾄ"",""ﾁﾖﾀﾞｸ"",""ﾁﾖﾀﾞ"",""Tokyo"",""Chiyoda-ku"",""Chiyoda"",0,0,0,0,0,0" & vbCrLf)
             Dim f = StartDemo(host)
-            Raise(f.txtMeiboName, "KeyDown", New KeyEventArgs(Keys.Y))
+            Raise(f.txtMeiboName, "OnKeyDown", New KeyEventArgs(Keys.Y))
             f.txtMeiboName.Text = "やまだ"
-            Raise(f.txtMeiboName, "KeyDown", New KeyEventArgs(Keys.Space))
+            Raise(f.txtMeiboName, "OnKeyDown", New KeyEventArgs(Keys.Space))
             f.txtMeiboName.Text = "やまだ　"
             Assert.Equal("ﾔﾏﾀﾞ", f.txtMeiboFurigana.Text)
 
             f.txtMeiboYuubinNo.Text = "100000"
-            Raise(f.txtMeiboYuubinNo, "KeyUp", New KeyEventArgs(Keys.D0))
+            Raise(f.txtMeiboYuubinNo, "OnKeyUp", New KeyEventArgs(Keys.D0))
             Assert.Equal("", f.txtMeiboAddress.Text)
             f.txtMeiboYuubinNo.Text = "1000001"
-            Raise(f.txtMeiboYuubinNo, "KeyUp", New KeyEventArgs(Keys.D1))
+            Raise(f.txtMeiboYuubinNo, "OnKeyUp", New KeyEventArgs(Keys.D1))
             Assert.Equal({"100-0001", "TokyoChiyoda-kuChiyoda"}, {f.txtMeiboYuubinNo.Text, f.txtMeiboAddress.Text})
             f.txtMeiboAddress.Text = ""
             f.txtMeiboYuubinNo.Text = "999-9999"
-            Raise(f.txtMeiboYuubinNo, "KeyUp", New KeyEventArgs(Keys.D9))
+            Raise(f.txtMeiboYuubinNo, "OnKeyUp", New KeyEventArgs(Keys.D9))
             f.txtMeiboYuubinNo.Text = "12a4567"
-            Raise(f.txtMeiboYuubinNo, "KeyUp", New KeyEventArgs(Keys.D7))
+            Raise(f.txtMeiboYuubinNo, "OnKeyUp", New KeyEventArgs(Keys.D7))
             Assert.Equal({"一致する郵便番号が見つかりませんでした。", "郵便番号が不正です。"}, host.Messages.Skip(1))
         End Using
     End Sub
@@ -403,7 +376,7 @@ Public Class MemberTests
             Assert.Equal({"コース PAR", "高橋　誠", SAMPLE_DATA_NAME, "山本　恵子"}, Result(f).Cast(Of DataRowView).Select(Function(r) CStr(r("氏名"))))
             f.cmbScPlayerName.SelectedItem = "山本　恵子"
             f.txtScMemo.Text = "ニアピン" & vbCrLf & "3H"
-            Raise(f.txtScMemo, "Validated")
+            Raise(f.txtScMemo, "OnValidated")
             Assert.Equal("ニアピン", ResultRow(f, "山本　恵子")("メモ"))
             Click(f.chkScSetCompe)
             Assert.False(f.pnlScCompe.Visible)
@@ -612,7 +585,7 @@ Public Class MemberTests
             Assert.Null(Member(f, "１２３４５６７８９０１"))
 
             f.txtMeiboName.Text = "山本　恵子"
-            Raise(f.pnlMeiboSyousai, "Enter")
+            Raise(f.pnlMeiboSyousai, "OnEnter")
             Assert.Equal("", f.txtMeiboName.Text)
 
             ClickCell(f.dgrdMeibo, Row(f, "田中　一郎"), 0)

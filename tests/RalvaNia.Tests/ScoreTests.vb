@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports RalvaNia
 
 ' Sc1–Sc11 and Sc13: the score tab's jobs, driven through frmRalvaNia's controls on the demo data
@@ -13,14 +12,8 @@ Public Class ScoreTests
 
     ' The owner "Yamada", registered at the second start; his empty template holds the demo courses.
     Private Shared Function Owner(ByVal host As AppHost) As frmRalvaNia
-        File.Copy(Path.Combine(host.Folder, "SampleRalvaNia.mdb"), Path.Combine(host.Folder, "RalvaNia.mdb"))
         File.Copy(Path.Combine(host.Folder, "SampleRalvaNia.mdb"), Path.Combine(host.Folder, "RefRalvaNia.mdb"), True)
-        host.Answer(DialogResult.Yes, Dialog(Of frmUserNameDia)(Sub(d)
-                                                                    d.txtMunInput1.Text = "Yamada"
-                                                                    d.txtMunInput2.Text = "ﾔﾏﾀﾞ"
-                                                                    d.btnUserNameGo.PerformClick()
-                                                                End Sub), DialogResult.OK)
-        Return host.Start()
+        Return host.StartAsOwner()
     End Function
 
     Private Shared Function Dialog(Of T As Form)(ByVal act As Action(Of T)) As Action(Of Form)
@@ -51,10 +44,6 @@ Public Class ScoreTests
         Return f.pnlClubPar.Controls(i).Text & "/" & f.pnlClubYard.Controls(i).Text & " " & f.txtScPlayCourseRate.Text & "/" & f.txtPlaySlopeRate.Text
     End Function
 
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
     ' Keys typed into the focused box, each raising KeyUp as a keyboard does.
     Private Shared Sub Type(ByVal f As frmRalvaNia, ByVal keys As String)
         For Each ch As Char In keys
@@ -73,12 +62,6 @@ Public Class ScoreTests
         Raise(b, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
-    Private Shared Sub ClickCell(ByVal g As DataGrid, ByVal row As Integer)
-        Dim r = g.GetCellBounds(row, 0)
-        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 3, r.Y + 3, 0)
-        Raise(g, "OnMouseDown", e)
-        Raise(g, "OnMouseUp", e)
-    End Sub
     Private Shared Function Row(ByVal v As DataView, ByVal col As String, ByVal value As String) As Integer
         Return Enumerable.Range(0, v.Count).First(Function(i) v(i)(col).ToString = value)
     End Function
@@ -416,10 +399,6 @@ Public Class ScoreTests
             Assert.Equal({"PH00011_1"}, Directory.GetFiles(photos).Select(Function(p) Path.GetFileName(p)))
         End Using
     End Sub
-
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
 
     <Fact>
     Public Sub Sc11_TheBlankCardPrintsAndThePanelsSwitch()

@@ -13,19 +13,6 @@ Public Class SettingsTests
         Return f
     End Function
 
-    ' The owner "Yamada" registered at the second start, on the demo data of the first.
-    Private Shared Function StartAsOwner(ByVal host As AppHost) As frmRalvaNia
-        File.Copy(Path.Combine(host.Folder, "SampleRalvaNia.mdb"), Path.Combine(host.Folder, "RalvaNia.mdb"))
-        Dim nameDialog As Action(Of Form) =
-            Sub(d)
-                CType(d, frmUserNameDia).txtMunInput1.Text = "Yamada"
-                CType(d, frmUserNameDia).txtMunInput2.Text = "ﾔﾏﾀﾞ"
-                CType(d, frmUserNameDia).btnUserNameGo.PerformClick()
-            End Sub
-        host.Answer(DialogResult.Yes, nameDialog, DialogResult.OK)
-        Return host.Start()
-    End Function
-
     ' Leaves the settings tab by 設定終了 and answers its questions.
     Private Shared Sub LeaveSettings(ByVal host As AppHost, ByVal f As frmRalvaNia, ByVal ParamArray answers() As Object)
         host.Answer(answers)
@@ -58,10 +45,6 @@ Public Class SettingsTests
         host.Answer(pick)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lbl, New Object() {EventArgs.Empty})
     End Sub
-
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
 
     <Fact>
     Public Sub ChangedSettingsAreSavedOnLeavingTheTabUsedByTheOtherTabsAndShownAfterARestart()
@@ -138,7 +121,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SaveAllDataCopiesTheProgramFolderTheCompetitionsAndThePhotosToTheChosenDrive()
         Using host As New AppHost
-            Dim f = StartAsOwner(host)
+            Dim f = host.StartAsOwner()
             Directory.CreateDirectory(Path.Combine(host.Folder, "Photo"))
             File.WriteAllText(Path.Combine(host.Folder, "Photo", "PH00001_1"), "photo")
             f.tabRalvaNia.SelectedTab = f.tpgDB
@@ -169,7 +152,7 @@ Public Class SettingsTests
             f.Dispose()
             File.Delete(Path.Combine(host.Folder, "RalvaNia.mdb"))
 
-            f = StartAsOwner(host)
+            f = host.StartAsOwner()
             f.tabRalvaNia.SelectedTab = f.tpgDB
             f.btnIniSaveCurData.PerformClick()
             Assert.Contains("保存先のドライブを選択してください。", host.Messages)
@@ -215,7 +198,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub InCompetitionModeTheManualButtonOpensTheCompetitionManual()
         Using host As New AppHost
-            StartAsOwner(host).Dispose()
+            host.StartAsOwner().Dispose()
             OpenCompeFormFlag = True
             Dim pick As Action(Of Form) =
                 Sub(d)

@@ -20,7 +20,7 @@ Public Class StatisticsTests
     End Function
 
     Private Shared Sub Mouse(ByVal c As Control, ByVal ev As String, ByVal b As MouseButtons, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
-        GetType(Control).GetMethod("OnMouse" & ev, Bf).Invoke(c, {New MouseEventArgs(b, 1, x, y, 0)})
+        Raise(c, "OnMouse" & ev, New MouseEventArgs(b, 1, x, y, 0))
     End Sub
 
     ' A user's choice in a combo: the mouse goes down on it, then an item is taken.
