@@ -88,5 +88,8 @@ Public Class AppHost
         For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Seen).ToList
             f.Dispose()
         Next
+        ' Mono's finalizers of fonts and drawings may not run beside the next test's drawing.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class

@@ -228,7 +228,9 @@ Public Class CourseTests
                 If opened.Length = 4 Then Exit For
                 Threading.Thread.Sleep(50)
             Next
-            Assert.Equal({"https://hcp.jga.or.jp/ratings/search", "https://courses.example/course.php", "http://www.alpha.example/", "http://www.beta.example/"}, opened)
+            ' The browser starts may end in any order.
+            Array.Sort(opened, StringComparer.Ordinal)
+            Assert.Equal({"http://www.alpha.example/", "http://www.beta.example/", "https://courses.example/course.php", "https://hcp.jga.or.jp/ratings/search"}, opened)
         End Using
     End Sub
 
