@@ -82,6 +82,14 @@ Public Class AppHost
         Return Start()
     End Function
 
+    '''<summary>The answer to frmCompeName: the competition of this name, opened or made.</summary>
+    Public Shared Function PickCompetition(ByVal name As String) As Action(Of Form)
+        Return Sub(d)
+                   CType(d, frmCompeName).txtNewCompeName.Text = name
+                   CType(d, frmCompeName).btnEndCompeSelect.PerformClick()
+               End Sub
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Stop()
         ' Closed dialogs are disposed here: Mono's finalizer of a form with an owner fails.

@@ -16,12 +16,7 @@ Public Class MemberTests
 
     ' Competition mode (start argument c) on the sample competition.
     Private Shared Function StartCompe(ByVal host As AppHost) As frmRalvaNia
-        Dim pick As Action(Of Form) =
-            Sub(d)
-                CType(d, frmCompeName).txtNewCompeName.Text = Sample
-                CType(d, frmCompeName).btnEndCompeSelect.PerformClick()
-            End Sub
-        host.Answer(pick, DialogResult.OK)
+        host.Answer(AppHost.PickCompetition(Sample), DialogResult.OK)
         Return host.Start()
     End Function
 
@@ -558,12 +553,7 @@ Public Class MemberTests
     <Fact>
     Public Sub CompetitionScoresFromCsvNeedARoundFirst()
         Using host As New AppHost("c")
-            Dim pick As Action(Of Form) =
-                Sub(d)
-                    CType(d, frmCompeName).txtNewCompeName.Text = "月例会"
-                    CType(d, frmCompeName).btnEndCompeSelect.PerformClick()
-                End Sub
-            host.Answer(pick)
+            host.Answer(AppHost.PickCompetition("月例会"))
             Dim f = host.Start()
             Dim cancel As Action(Of Form) = Sub(d) d.Controls.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
             host.Answer(DialogResult.OK, cancel)

@@ -264,10 +264,7 @@ Public Class ScoreTests
         Using host As New AppHost
             Demo(host).Dispose()
             OpenCompeFormFlag = True
-            host.Answer(Dialog(Of frmCompeName)(Sub(d)
-                                                    d.txtNewCompeName.Text = "小原商事-月例コンペ（サンプル）"
-                                                    d.btnEndCompeSelect.PerformClick()
-                                                End Sub), DialogResult.OK)
+            host.Answer(AppHost.PickCompetition("小原商事-月例コンペ（サンプル）"), DialogResult.OK)
             Dim f = host.Start()
             OpenCompeFormFlag = False
             Assert.Equal("[COMPE],石井　正和,小原　次郎", String.Join(",", f.cmbScPlayerName.Items.Cast(Of String).Take(3)))

@@ -200,12 +200,7 @@ Public Class SettingsTests
         Using host As New AppHost
             host.StartAsOwner().Dispose()
             OpenCompeFormFlag = True
-            Dim pick As Action(Of Form) =
-                Sub(d)
-                    CType(d, frmCompeName).txtNewCompeName.Text = "月例会"
-                    CType(d, frmCompeName).btnEndCompeSelect.PerformClick()
-                End Sub
-            host.Answer(pick)
+            host.Answer(AppHost.PickCompetition("月例会"))
             Dim f = host.Start()
             OpenCompeFormFlag = False
             Assert.Equal({"https://support.example/doc/compe_manual.pdf"}, OpenedPages(f, f.btnGFHP))

@@ -54,12 +54,7 @@ Public Class StartTests
         Using host As New AppHost
             StartAsOwner(host).Dispose()
             OpenCompeFormFlag = True
-            Dim pick As Action(Of Form) =
-                Sub(d)
-                    CType(d, frmCompeName).txtNewCompeName.Text = "月例会"
-                    CType(d, frmCompeName).btnEndCompeSelect.PerformClick()
-                End Sub
-            host.Answer(pick)
+            host.Answer(AppHost.PickCompetition("月例会"))
             Dim f = host.Start()
             Assert.Equal(3, UserDataMode)
             Assert.Equal("[COMPE]", MainMemberName(f))
