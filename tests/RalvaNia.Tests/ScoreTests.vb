@@ -368,7 +368,8 @@ Public Class ScoreTests
         Using host As New AppHost
             Dim f = Owner(host)
             NewRound(host, f, 0)
-            Dim img = Path.Combine(host.Folder, "green.png")
+            ' Not in the folder the file dialog lists: Mono's thumbnail thread there can deadlock with Open.
+            Dim img = Path.Combine(Directory.CreateDirectory(Path.Combine(host.Folder, "img")).FullName, "green.png")
             Using b As New Drawing.Bitmap(40, 30) : b.Save(img, Drawing.Imaging.ImageFormat.Png) : End Using
             Dim photos = Path.Combine(host.Folder, "Photo")
             Dim pick = Function(file As String) Dialog(Of Form)(Sub(d)
