@@ -547,12 +547,12 @@ Partial Public Class frmRalvaNia
                 StDrawAnlzScrGraph()
             End If
         ElseIf tabRalvaNia.SelectedTab Is tpgScore Then
-            ' Delt is zero or negative, so the page moves up and the three heights grow by the
-            ' same amount to keep filling the tab.
+            ' Delt is zero or negative, so the page moves up and the three heights grow by this
+            ' click's step to keep filling the tab.
+            pnlScorePage.Height -= Delt - pnlScorePage.Top
+            pnlScDgrdCtrl.Height -= Delt - pnlScorePage.Top
+            dgrdPlayName.Height -= Delt - pnlScorePage.Top
             pnlScorePage.Top = Delt
-            pnlScorePage.Height -= Delt
-            pnlScDgrdCtrl.Height -= Delt
-            dgrdPlayName.Height -= Delt
         ElseIf tabRalvaNia.SelectedTab Is tpgCourse Then
             pnlCourcePage.Top = PageShiftUPDwnI * 100
         ElseIf tabRalvaNia.SelectedTab Is tpgInit Then
@@ -624,10 +624,10 @@ Partial Public Class frmRalvaNia
                     ScSetPrivateDatagridStyle()
                 End If
             Else
+                pnlScorePage.Width -= Delt - pnlScorePage.Left
+                pnlScDgrdCtrl.Width -= Delt - pnlScorePage.Left
+                dgrdPlayName.Width -= Delt - pnlScorePage.Left
                 pnlScorePage.Left = Delt
-                pnlScorePage.Width -= Delt
-                pnlScDgrdCtrl.Width -= Delt
-                dgrdPlayName.Width -= Delt
             End If
         ElseIf tabRalvaNia.SelectedTab Is tpgCourse Then
             pnlCourcePage.Left = PageShiftRightLeftI * 100

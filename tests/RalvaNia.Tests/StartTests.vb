@@ -104,4 +104,19 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PagingUpDownAndRightLeftGivesTheScoreListItsSizeBack()
+        Using host As New AppHost
+            host.Answer(DialogResult.OK)
+            Dim f = host.Start()
+            Dim sizes = Function() {f.pnlScorePage.Size, f.pnlScDgrdCtrl.Size, f.dgrdPlayName.Size}
+            Dim before = sizes()
+            For Each b In {f.btnMovePageDown, f.btnMovePageDown, f.btnMovePageUp, f.btnMovePageUp, f.btnMovePageRight, f.btnMovePageRight, f.btnMovePageLeft, f.btnMovePageLeft, f.btnMovePageLeft}
+                b.PerformClick()
+            Next
+            Assert.Equal(Drawing.Point.Empty, f.pnlScorePage.Location)
+            Assert.Equal(before, sizes())
+        End Using
+    End Sub
+
 End Class
