@@ -220,6 +220,8 @@ Partial Public Class frmRalvaNia
             Else
                 nudShowClubYear.Value = 5
             End If
+            ' Mono raises no MouseUp for the arrows: their change refilters, once Load has set the value.
+            AddHandler nudShowClubYear.ValueChanged, AddressOf nudShowClubYear_MouseUp
 
             ' Competition mode replaces null PlyNmOpt5 values with empty strings so later string
             ' reads never meet DBNull.

@@ -469,7 +469,7 @@ ScDtChked:
         ScSetPlayInfoFilter()
     End Sub
 
-    Private Sub nudShowClubYear_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles nudShowClubYear.MouseUp
+    Private Sub nudShowClubYear_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudShowClubYear.MouseUp
         '現在のプレイ情報を保存
         If Not (ScorePageFromMeibo Or ScorePageFromCourse Or ScorePageFromStatics) Then
             ScPlayInfoUpdate(False)

@@ -208,8 +208,12 @@ Public Class ScoreTests
             f.cmbScSortClub.SelectedItem = "丹沢みどりヶ丘カントリークラブ"
             Assert.Equal("4", f.lblPlayInfoRndN.Text)
             f.rbtnPlayInfoKikan.Checked = True
-            f.nudShowClubYear.Value = 1
-            Raise(f.nudShowClubYear, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+            Dim arrows = f.nudShowClubYear.Controls(0)  ' Mono's spinner: its lower half is the down arrow
+            Dim press As New MouseEventArgs(MouseButtons.Left, 1, arrows.Width \ 2, arrows.Height * 3 \ 4, 0)
+            For i = 1 To 5
+                Raise(arrows, "OnMouseDown", press) : Raise(arrows, "OnMouseUp", press)
+            Next
+            Assert.Equal(1D, f.nudShowClubYear.Value)
             Dim lastYear = Function(club As String) f.DsRalvaNia1.T_PlayInfo.Select("ClubName LIKE '" & club & "' AND Date > #" & Today.AddYears(-1).ToString("MM'/'dd'/'yyyy") & "#").Length
             Assert.Equal(lastYear("丹沢*"), f.dvPlayInfo.Count)
             f.btnScShowAllCoursePlay.PerformClick()
