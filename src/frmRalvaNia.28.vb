@@ -491,7 +491,10 @@ NextStep0:
                     End While
                     daMeiboA.Update(DsRalvaNia1, "T_Meibo")
                 End If
+                ' Unbound meanwhile: Mono's DataGrid fails when its emptied view gets its rows back.
+                dgrdMeibo.DataSource = Nothing
                 Call MbSetMeiboFilter()
+                dgrdMeibo.DataSource = dvMeibo
             Else
                 CurrentRN = dgrdMeibo.CurrentCell.RowNumber
                 ' Exactly one selected row is required. FindError is set on the first selected

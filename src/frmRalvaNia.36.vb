@@ -673,7 +673,10 @@ ScDtChked:
 
             ' The new row joins the table only after every field is set.
             If AddMode Then
+                ' Unbound meanwhile: Mono's DataGrid fails when its empty view gets a row.
+                dgrdPlayInfo.DataSource = Nothing
                 DsRalvaNia1.T_PlayInfo.Rows.Add(DWriter)
+                dgrdPlayInfo.DataSource = dvPlayInfo
             End If
             DWriter.EndEdit()
 

@@ -396,6 +396,9 @@ Partial Public Class frmRalvaNia
 
                 If MsgBox(DeleteTargetDate & "、" & PlayInfoName & " のスコアカードを削除します。" & Chr(13) & Chr(10) & "   よろしいですか", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
                 dvPlayInfo.Item(CurRowNumber).Delete()
+                ' Mono's DataGrid keeps the deleted bottom row as its current row: bound again, it has none.
+                dgrdPlayInfo.DataSource = Nothing
+                dgrdPlayInfo.DataSource = dvPlayInfo
                 ' The round row is removed from the database before its photos, so a failure while
                 ' deleting files leaves the round already gone.
                 daPlayinfoA.Update(DsRalvaNia1, "T_PlayInfo")

@@ -94,6 +94,7 @@ Public Class MemberTests
             Hold(Keys.Shift, Sub() f.btnMeiboDelete.PerformClick())
             Assert.Contains("一時登録者全員をメンバー登録から削除します。 よろしいですか？", host.Messages)
             Assert.Equal({SAMPLE_DATA_NAME, "田中　一郎", "山本　恵子", "高橋　誠"}, f.DsRalvaNia1.T_Meibo.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Name"))))
+            Assert.DoesNotContain("", host.Messages)
         End Using
     End Sub
 

@@ -106,6 +106,24 @@ Public Class ScoreTests
     End Sub
 
     <Fact>
+    Public Sub Sc1_ANewOwnersFirstRoundIsSavedAndTheNextTakesItsCourse()
+        Using host As New AppHost
+            Dim f = Owner(host)
+            ' No rounds yet, as for a new owner: the first round is added to an empty round list.
+            For Each r As DataRow In f.DsRalvaNia1.T_PlayInfo.Rows : r.Delete() : Next
+            f.daPlayinfoA.Update(f.DsRalvaNia1, "T_PlayInfo")
+            f.Dispose()
+            f = host.Start()
+            Assert.Equal(0, f.dvPlayInfo.Count)
+            NewRound(host, f, 1)
+            f.btnPlayDataUpdateMain.PerformClick()
+            NewRound(host, f, 0)
+            Assert.DoesNotContain("入力データが正常に登録されませんでした。", host.Messages)
+            Assert.Equal("湘南しおかぜゴルフ倶楽部 4/389 70.1/124", f.txtScClubName.Text & " " & Card(f, 0))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Sc1_UpdatedCourseDataShowsOldNamesClosedCoursesAndHomePages()
         Using host As New AppHost
             Dim f = Demo(host)
@@ -364,6 +382,21 @@ Public Class ScoreTests
             Dim g = host.Start()
             Assert.Equal(9, g.dvPlayInfo.Count)
             Assert.Equal("2026/11/01 10000 2", g.dtpScDate.Value.ToString("yyyy'/'MM'/'dd") & " " & g.txtTotalPlayFee.Text & " " & g.dvPlayName.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sc9_DeletingTheBottomRoundShowsTheFirstAndTheListStaysRight()
+        Using host As New AppHost
+            Dim f = Demo(host)
+            f.cmbScSortClub.SelectedItem = "丹沢みどりヶ丘カントリークラブ"
+            ClickCell(f.dgrdPlayInfo, 3)
+            host.Answer(DialogResult.OK)
+            f.btnPlayInfoDelete.PerformClick()
+            Assert.DoesNotContain("", host.Messages)
+            Assert.Equal(CDate(f.dvPlayInfo(0)("Date")) & " 1", f.dtpScDate.Value.Date & " " & f.lblPlayInfoCurRow.Text)
+            ClickCell(f.dgrdPlayInfo, 2)
+            Assert.Equal(CDate(f.dvPlayInfo(2)("Date")), f.dtpScDate.Value.Date)
         End Using
     End Sub
 
