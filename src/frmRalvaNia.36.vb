@@ -537,6 +537,9 @@ ScDtChked:
     End Sub
 
     Private Sub ScSetDvPlayNameFilter()
+        ' Unbound meanwhile: Mono's DataGrid fails when its empty view gets rows.
+        Dim GridView As Object = dgrdPlayName.DataSource
+        dgrdPlayName.DataSource = Nothing
         If UserDataMode = 3 Then
             ' In UserDataMode 3, players whose PlyNmOpt5 is '不参加' are hidden, but the [COMPE] row
             ' is always kept.
@@ -546,6 +549,7 @@ ScDtChked:
         End If
 
         dvPlayName.Sort = ""
+        dgrdPlayName.DataSource = GridView
     End Sub
 
     ''' <summary>

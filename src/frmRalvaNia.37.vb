@@ -267,7 +267,11 @@ Partial Public Class frmRalvaNia
             PlyNameRow.Item("TeeN") = CByte(cmbSc_PlayTee.SelectedIndex())
             PlyNameRow.Item("Memo") = txtScMemo.Text
             If NewName = True Then
+                ' Unbound meanwhile: Mono's DataGrid fails when its empty view gets a row.
+                Dim GridView As Object = dgrdPlayName.DataSource
+                dgrdPlayName.DataSource = Nothing
                 DsRalvaNia1.T_PlayName.Rows.Add(PlyNameRow)
+                dgrdPlayName.DataSource = GridView
             End If
             ' T_PlayName is written first so the player ID exists before the score tables that use
             ' it.

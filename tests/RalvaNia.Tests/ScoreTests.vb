@@ -282,6 +282,21 @@ Public Class ScoreTests
     End Sub
 
     <Fact>
+    Public Sub Sc6_AfterANewRoundTheResultsListShowsItsRowAndTheClickedPlayerIsTheOneToDelete()
+        Using host As New AppHost
+            Dim f = Demo(host)
+            NewRound(host, f, 0)
+            Assert.Equal(1, f.dgrdPlayName.VisibleRowCount)
+            ClickCell(f.dgrdPlayInfo, Enumerable.Range(0, f.dvPlayInfo.Count).First(Function(i) CDate(f.dvPlayInfo(i)("Date")) = #3/29/2026#))
+            ClickCell(f.dgrdPlayName, Row(f.dvPlayName, "Name", "田中　一郎"))
+            ClickCell(f.dgrdPlayName, Row(f.dvPlayName, "Name", "高橋　誠"))
+            host.Answer(DialogResult.Cancel)
+            f.btnScDeleteScore.PerformClick()
+            Assert.StartsWith("高橋　誠　のスコアを削除します。", host.Messages.Last)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Sc6_TheCompetitionPlayerListCanBeIn50SoundOrder()
         Using host As New AppHost
             Demo(host).Dispose()
@@ -395,6 +410,7 @@ Public Class ScoreTests
             f.btnPlayInfoDelete.PerformClick()
             Assert.DoesNotContain("", host.Messages)
             Assert.Equal(CDate(f.dvPlayInfo(0)("Date")) & " 1", f.dtpScDate.Value.Date & " " & f.lblPlayInfoCurRow.Text)
+            Assert.Equal(f.dvPlayName.Count, f.dgrdPlayName.VisibleRowCount)
             ClickCell(f.dgrdPlayInfo, 2)
             Assert.Equal(CDate(f.dvPlayInfo(2)("Date")), f.dtpScDate.Value.Date)
         End Using
