@@ -287,7 +287,7 @@ Public Class ScoreTests
             Dim f = Demo(host)
             NewRound(host, f, 0)
             Assert.Equal(1, f.dgrdPlayName.VisibleRowCount)
-            ClickCell(f.dgrdPlayInfo, Enumerable.Range(0, f.dvPlayInfo.Count).First(Function(i) CDate(f.dvPlayInfo(i)("Date")) = #3/29/2026#))
+            ClickCell(f.dgrdPlayInfo, Row(f.dvPlayInfo, "Date", #3/29/2026#.ToString))
             ClickCell(f.dgrdPlayName, Row(f.dvPlayName, "Name", "田中　一郎"))
             ClickCell(f.dgrdPlayName, Row(f.dvPlayName, "Name", "高橋　誠"))
             host.Answer(DialogResult.Cancel)
