@@ -6,7 +6,7 @@ Public Class frmCompeName
     ''' Names become file names under CompeDirPath with ".mdb" added, so separators, dots and both
     ''' half- and full-width symbol forms are refused.
     ''' </summary>
-    Dim CompeNameCheckChr() As String = {"@", "＠", "<", "＜", "\", "￥", "/", "／", "＼", "＼", "."}
+    Dim CompeNameCheckChr() As String = {"@", "＠", "<", "＜", "\", "￥", "/", "／", "＼", "＼", ".", ":", "?", "*", """", "|", ">"}
     Private Sub frmCompeName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim RalvaNiaOpen As New frmRalvaNia
         lblCompeNote.Text = "★「コンペ名称」には、団体名（会社名、同好会名など）を入力します。" & vbCrLf & vbCrLf _
@@ -102,7 +102,7 @@ SkipNextDir:
         End If
 
         If NewCompeInputStr = "小原商事-月例コンペ（サンプル）" Then
-            If MsgBox("コンペのサンプルデータです。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then Exit Sub
+            If MsgBox("コンペのサンプルデータです。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then NewCompeInputStr = "" : Exit Sub
         End If
 
         ' The chosen name reaches the caller only through NewCompeInputStr.
