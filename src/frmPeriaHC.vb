@@ -220,6 +220,9 @@ Public Class frmPeriaHC
         Dim sum_par4 As Integer = 0
         Dim sum_par5 As Integer = 0
         Dim sum_parall As Integer = 0
+        Dim front_par3 As Integer = 0
+        Dim front_par4 As Integer = 0
+        Dim front_par5 As Integer = 0
 
         Try
             If rbtnPeModeNone.Checked Then
@@ -238,10 +241,13 @@ Public Class frmPeriaHC
                     Select Case CInt(PeriaParam.CourseInfo(h))
                         Case 3
                             sum_par3 = sum_par3 + 1
+                            If h <= 8 Then front_par3 = front_par3 + 1
                         Case 4
                             sum_par4 = sum_par4 + 1
+                            If h <= 8 Then front_par4 = front_par4 + 1
                         Case 5
                             sum_par5 = sum_par5 + 1
+                            If h <= 8 Then front_par5 = front_par5 + 1
                     End Select
                     sum_parall = sum_parall + CInt(PeriaParam.CourseInfo(h))
                 End If
@@ -255,7 +261,7 @@ Public Class frmPeriaHC
                 ' Peria needs one par 3, one par 4 and one par 5 per half: 2*3 + 2*4 + 2*5 = 24. A
                 ' checked hole whose par is not 3, 4 or 5 adds to the total but to no count, so
                 ' the total check rejects it.
-                If sum_par3 = 2 AndAlso sum_par4 = 2 AndAlso sum_par5 = 2 Then
+                If sum_par3 = 2 AndAlso sum_par4 = 2 AndAlso sum_par5 = 2 AndAlso front_par3 = 1 AndAlso front_par4 = 1 AndAlso front_par5 = 1 Then
                     If sum_parall = 24 Then
                     Else
                         GoTo SKIPError
@@ -284,6 +290,11 @@ Public Class frmPeriaHC
                     GoTo SKIPError
                 End If
             ElseIf rbtnPeMode6.Checked Then
+            End If
+
+            If (rbtnPeDblPlusCut.Checked AndAlso Not IsNumeric(txtPeDblParPlusCut.Text)) OrElse (rbtnPeParPlusCut.Checked AndAlso Not IsNumeric(txtPeParPlusCut.Text)) Then
+                MsgBox("打数制限の値が異常です。")
+                Exit Sub
             End If
 
             ' Every check above runs before the first write, so a rejected layout leaves
