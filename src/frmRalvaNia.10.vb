@@ -550,6 +550,7 @@ Partial Public Class frmRalvaNia
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox("", , Err.Description)
         End Try
 
@@ -624,6 +625,7 @@ Partial Public Class frmRalvaNia
         Return True
 
 ErrorHandler:
+        FileClose(1)
         Return True
 
 
