@@ -141,6 +141,7 @@ Partial Public Class frmRalvaNia
 
         Catch myException As Exception
             MsgBox("", , Err.Description)
+            Throw
         End Try
     End Sub
     Private Function CiRecoverRefCourseData() As Boolean
@@ -161,8 +162,7 @@ Partial Public Class frmRalvaNia
             MyCommand.Connection = cnTmp
             MyCommand.Connection.Open()
             ' All course rows are cleared before any reference row is read. CiDeleteCourseTables
-            ' reports its own errors and returns no status, so the import goes on after it either
-            ' way.
+            ' reports its own errors and passes them on, so a failed delete stops the import.
             CiDeleteCourseTables()
             For TblIndex = 0 To CourseTables.Length - 1
                 TableName = CourseTables(TblIndex)
