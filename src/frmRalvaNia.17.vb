@@ -77,14 +77,14 @@ Partial Public Class frmRalvaNia
                 ' Option Compare Text makes the "<>" test case-insensitive, so ".MDB" is kept; a
                 ' path such as C:\bk\golf.dat becomes C:\bk\golf.mdb.
                 CommpeNameLen = BkUpFileName.LastIndexOf(".")  '拡張子の'.'位置を求める
-                If CommpeNameLen > 0 Then
+                If CommpeNameLen > 0 AndAlso CommpeNameLen > BkUpFileName.LastIndexOf("\") Then
                     FileExpansion = BkUpFileName.Substring(CommpeNameLen) '拡張子取得
                     If FileExpansion <> ".mdb" Then
                         MsgBox("拡張子は自動的に 'mdb' が付けられます。")
-                        BkUpFileName = BkUpFileName.Replace(FileExpansion, ".mdb")
+                        BkUpFileName = BkUpFileName.Substring(0, CommpeNameLen) & ".mdb"
                     End If
                 Else
-                    ' With no dot at all the extension is appended: C:\bk\golf becomes
+                    ' With no dot in the file name the extension is appended: C:\bk\golf becomes
                     ' C:\bk\golf.mdb.
                     BkUpFileName = BkUpFileName & ".mdb"
                 End If
@@ -173,6 +173,7 @@ Partial Public Class frmRalvaNia
         Dim BackUpFileDB As String = ""
         Dim OrgRalvaNia As String = ""
         Dim RefRalvaNia As String
+        Dim LiveReplaced As Boolean = False
 
         '------------------------------------------
         Try
@@ -186,7 +187,7 @@ Partial Public Class frmRalvaNia
             BkUpPath = ""
             FDlg.CheckFileExists = False
 
-            LastBkUpPath = GetLastBkUpPath()    '前回のバックアップ先を取得
+            LastBkUpPath = GetLastBkUpPath().TrimEnd(ControlChars.Cr, ControlChars.Lf)    '前回のバックアップ先を取得
             If LastBkUpPath <> "" Then
                 If IO.Directory.Exists(LastBkUpPath) Then
                     FDlg.InitialDirectory = LastBkUpPath
@@ -276,16 +277,19 @@ Partial Public Class frmRalvaNia
                     End If
                     ' The live file becomes the empty template and is loaded before DbVersionUpDB
                     ' runs; on failure the snapshot is copied back.
+                    LiveReplaced = True
                     System.IO.File.Copy(RefRalvaNia, OrgRalvaNiaDB, True)
                     '
                     FillRalvaNia()
                     If Not DbVersionUpDB(True, True, True, True) Then
                         System.IO.File.Copy(OrgRalvaNia, OrgRalvaNiaDB, True)
+                        FillRalvaNia()
                         MsgBox("データのバージョンアップが正常に処理できませんでした。")
                         Cursor = System.Windows.Forms.Cursors.Default
                         Exit Sub
                     End If
                 Else
+                    LiveReplaced = True
                     System.IO.File.Copy(BkUpPath, OrgRalvaNiaDB, True)
                     Directory.SetCurrentDirectory(RalvaNiaStartUpPath)
                 End If
@@ -344,6 +348,10 @@ ErrBkUp:
         Catch ex As Exception
             Cursor = System.Windows.Forms.Cursors.Default
             MsgBox("データが異常なため、正常に処理できませんでした。")
+            If LiveReplaced Then
+                System.IO.File.Copy(OrgRalvaNia, OrgRalvaNiaDB, True)
+                FillRalvaNia()
+            End If
         Finally
             If Dir(OrgRalvaNia) <> "" Then
                 File.Delete(OrgRalvaNia)
@@ -504,6 +512,9 @@ ErrBkUp:
             aYear = CType(Me.txtAddYearToAll.Text, Integer)
             RowCount = DsRalvaNia1.T_PlayInfo.Rows.Count
             For i = 0 To RowCount - 1
+                If IsDBNull(DsRalvaNia1.T_PlayInfo.Rows(i)("Date")) Then
+                    Continue For
+                End If
                 ' AddYears keeps month and day: 2019-03-10 plus 1 gives 2020-03-10, and 29
                 ' February moved to a non-leap year becomes 28 February.
                 DateWk = (CType(DsRalvaNia1.T_PlayInfo.Rows(i)("Date"), Date)).AddYears(aYear)
@@ -514,6 +525,9 @@ ErrBkUp:
 
             RowCount = DsRalvaNia1.T_PlayName.Rows.Count
             For i = 0 To RowCount - 1
+                If IsDBNull(DsRalvaNia1.T_PlayName.Rows(i)("Date")) Then
+                    Continue For
+                End If
                 DateWk = (CType(DsRalvaNia1.T_PlayName.Rows(i)("Date"), Date)).AddYears(aYear)
                 DsRalvaNia1.T_PlayName.Rows(i)("Date") = DateWk
             Next i
