@@ -430,7 +430,10 @@ ExitReadJGARate:
     Private Sub btnNewCourseInfoData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewCourseInfoData.Click
 
         ' The current screen is saved before it is cleared for a new entry.
-        CiUpdateClubData()
+        If Not CiUpdateClubData() Then
+            MsgBox("画面で入力中のデータは正常に登録されませんでした。")
+            Exit Sub
+        End If
         '画面クリア
         CiInitGamen()
         CiSetCourseInfoCurrentID(-2)
@@ -624,9 +627,9 @@ ExitReadJGARate:
                 If p >= 2 Then
                     VerNo = CInt(Mid(filename, 2, p - 1))
                 Else
-                    ' A single file without the marker makes the whole result 0 rather than being
-                    ' skipped; non-numeric digits make CInt throw, which also returns 0.
-                    Return 0
+                    ' A file without the marker is skipped; non-numeric digits make CInt throw,
+                    ' which returns 0.
+                    VerNo = 0
                 End If
                 If VerNo > ExpMaxVerNo Then
                     ExpMaxVerNo = VerNo
