@@ -93,8 +93,8 @@ Partial Public Class frmRalvaNia
                 Dim e2 As Integer
                 s = Tmp.IndexOf("＃")
                 e2 = Tmp.IndexOf("＄")
-                ' A file lacking either marker after its first character ends the search with no
-                ' match, even if a later file would match.
+                ' A file lacking either marker after its first character is skipped, and the
+                ' search goes on with the next file.
                 If s > 0 And e2 > 0 Then
                     ' A non-numeric ID between the markers throws, and the Catch returns "" after
                     ' showing the error.
@@ -107,7 +107,7 @@ Partial Public Class frmRalvaNia
                         Exit While
                     End If
                 Else
-                    Return ""
+                    Tmp = Dir()
                 End If
             End While
             Return CourseFName
@@ -234,6 +234,7 @@ Partial Public Class frmRalvaNia
                 ' Only 10 and 1 are reported. Every other result is shown as a successful update.
                 If ImportResult = 10 Then
                     MsgBox("「" & CurrentClubName & "」 " & "のゴルフ場データの更新に失敗しました。")
+                    File.Copy(DbBackupPath, DatabasePath, True)
                 ElseIf ImportResult = 1 Then
                     MsgBox("「" & CurrentClubName & "」 " & "は Lock されているため更新できません。。")
                 Else
