@@ -201,12 +201,12 @@ Partial Public Class frmRalvaNia
             End If
             ' The first two characters of Address are the prefecture key, used both for the mode 3
             ' filter and in the file name.
-            KenCode = CStr(CiRow.Item("Address")).Substring(0, 2)
+            KenCode = Microsoft.VisualBasic.Left(If(IsDBNull(CiRow.Item("Address")), "", CStr(CiRow.Item("Address"))), 2)
 
             If ExpMode = 3 Then
                 ' Only the first two characters of the combo text are compared with the address
                 ' prefix.
-                ExpdataFName = cmbClubKensakuKen.Text.Substring(0, 2)
+                ExpdataFName = Microsoft.VisualBasic.Left(cmbClubKensakuKen.Text, 2)
                 If ExpdataFName <> KenCode Then Return 4 '県外データ(but 設定ファイルを持っていた)
             End If
 
@@ -451,6 +451,11 @@ Partial Public Class frmRalvaNia
 
 
             PaRow = DsRalvaNia1.T_ClubPar.Rows.Find(ClubID)
+            If PaRow Is Nothing Then
+                PaRow = DsRalvaNia1.T_ClubPar.NewRow
+                PaRow.Item("ID") = ClubID
+                DsRalvaNia1.T_ClubPar.Rows.Add(PaRow)
+            End If
             For ColCnt = 0 To 37
                 ColStr = DsRalvaNia1.T_ClubPar.Columns(ColCnt).ColumnName
                 If ColStr <> "ID" Then
@@ -463,6 +468,11 @@ Partial Public Class frmRalvaNia
 
             'Club HDCP Add co3
             HDcpRow = DsRalvaNia1.T_ClubHDCP.Rows.Find(ClubID)
+            If HDcpRow Is Nothing Then
+                HDcpRow = DsRalvaNia1.T_ClubHDCP.NewRow
+                HDcpRow.Item("ID") = ClubID
+                DsRalvaNia1.T_ClubHDCP.Rows.Add(HDcpRow)
+            End If
             For ColCnt = 0 To 27
                 ColStr = DsRalvaNia1.T_ClubHDCP.Columns(ColCnt).ColumnName
                 If ColStr <> "ID" Then
