@@ -14,8 +14,8 @@ Partial Public Class frmRalvaNia
     Private Sub btnCourseInfoInputCancel_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCourseInfoInputCancel.MouseUp
         If MsgBox("画面で入力中のデータを破棄してもよろしいですか。（登録済みのデータは変更されません。）", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Call CiInitGamen()
+            CourceDataChangedFlag = False
         End If
-        CourceDataChangedFlag = False
     End Sub
 
     Private Sub pnlCi_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlCiRate.Enter, pnlCiYard.Enter, pnlCiHallGreen.Enter
@@ -332,7 +332,7 @@ Partial Public Class frmRalvaNia
         Next
         ' A full rebuild (negative ID) first resets every course to DefltDate and -1, so courses
         ' with no remaining play rows lose their old date. A single-ID update skips this and only
-        ' writes the clubs found for that one row.
+        ' writes the club of that one row when its date is not older than the stored one.
         If UpdatedPlayInfoID < 0 Then
             For i = 0 To DsRalvaNia1.T_CourseInfo.Rows.Count - 1
                 DsRalvaNia1.T_CourseInfo.Rows(i)("LastPlayDate") = DefltDate
@@ -346,8 +346,12 @@ Partial Public Class frmRalvaNia
                 ' the course ID. Clubs with no matching course are skipped.
                 drs = DsRalvaNia1.T_CourseInfo.Rows.Find(ClubAndDate(i).ClubID)
                 If Not drs Is Nothing Then
-                    drs("LastPlayDate") = ClubAndDate(i).PlayDate
-                    drs("PlayInfoID") = ClubAndDate(i).PlayInfoID
+                    If UpdatedPlayInfoID < 0 OrElse IsDBNull(drs("LastPlayDate")) OrElse IsDBNull(drs("PlayInfoID")) _
+                        OrElse CInt(drs("PlayInfoID")) = ClubAndDate(i).PlayInfoID _
+                        OrElse CDate(drs("LastPlayDate")) <= ClubAndDate(i).PlayDate Then
+                        drs("LastPlayDate") = ClubAndDate(i).PlayDate
+                        drs("PlayInfoID") = ClubAndDate(i).PlayInfoID
+                    End If
                 End If
             Next
         End If
