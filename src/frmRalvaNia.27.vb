@@ -79,11 +79,7 @@ Partial Public Class frmRalvaNia
 
     Private Sub dgrdMeibo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgrdMeibo.MouseDown
         'MbAllowDgrdMouseup = False と記録, ScoreCardを表示(右クリック)か本人に反映
-        Dim DbRightC As Boolean = False
         Try
-            If (e.Button() = System.Windows.Forms.MouseButtons.Right) And (UserDataMode = 3) Then
-                DbRightC = True
-            End If
             ' Cleared before any early exit so MouseUp does nothing unless this handler reaches
             ' the end of the normal-edit branch, where it is set back to True.
             MbAllowDgrdMouseup = False
@@ -140,9 +136,9 @@ Partial Public Class frmRalvaNia
                 ' then looked up again by ID, so the selection follows the record rather than the
                 ' clicked position.
                 DbMeiboIDToRead = CInt(dvMeibo.Item(DgSelRow).Item("ID"))
-                ' A right-click in mode 3 skips saving the current entry, because MouseUp saves
-                ' after toggling the Temp flag.
-                If Not DbRightC Then MbMeiboUpdate()
+                ' The current entry is saved before the clicked record is loaded. After a
+                ' right-click in mode 3, MouseUp saves the loaded record after toggling the Temp flag.
+                MbMeiboUpdate()
                 MbReadFromMeiboDgrd(DbMeiboIDToRead)
                 Dim I As Integer
                 For I = 0 To dvMeibo.Count - 1
