@@ -413,7 +413,7 @@ Partial Public Class frmRalvaNia
             ' row.
             For i = 0 To PlayerCount
                 If CStr(dvMeibo(i)("Name")) <> "[COMPE]" Then
-                    If dvMeibo(i)("Temp") Then
+                    If Not IsDBNull(dvMeibo(i)("Temp")) AndAlso CBool(dvMeibo(i)("Temp")) Then
                         dvMeibo(i)("MeiboOpt2") = ""
                         dvMeibo(i)("MeiboOpt3") = ""
                         dvMeibo(i)("MeiboOpt4") = ""
@@ -506,6 +506,7 @@ NextStep0:
                             Exit Sub
                         Else
                             FindError = True
+                            CurrentRN = i
                         End If
                     End If
                 Next
