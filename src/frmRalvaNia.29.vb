@@ -377,6 +377,7 @@ Partial Public Class frmRalvaNia
                 End If
             Next
             dvMeibo.Sort = OldDvMeiboSort
+            daMeiboA.Update(DsRalvaNia1, "T_Meibo")
 
             MbMeiboUpdate = True
         Catch ex As Exception
