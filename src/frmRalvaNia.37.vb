@@ -546,6 +546,7 @@ Partial Public Class frmRalvaNia
         diaClubName.ShowDialog()
         If diaClubName.DialogResult = Windows.Forms.DialogResult.Cancel Then
             lblScWarning.Text = ""
+            diaClubName.Dispose()
             Exit Sub
         End If
         If IsNumeric(HomeCourseId) AndAlso (HomeCourseId >= 0) Then
@@ -569,6 +570,7 @@ Partial Public Class frmRalvaNia
             InitCompeParam()
 
         End If
+        diaClubName.Dispose()
         If Trim(txtScClubName.Text) <> "" Then
             lblScWarning.Text = "新規のプレイデータの入力ができます。"
         End If
@@ -748,7 +750,10 @@ Partial Public Class frmRalvaNia
 
         newFrm = New frmShowPhoto
         CurRow = dgrdPlayInfo.CurrentCell.RowNumber
-        If dvPlayInfo.Count < 1 Then Exit Sub
+        If dvPlayInfo.Count < 1 Then
+            newFrm.Dispose()
+            Exit Sub
+        End If
         ' Passes every round ID in the current view order, plus the current row index, to the
         ' photo form. An empty view returns before the form is shown.
         ReDim PlayInfoIDArr(dvPlayInfo.Count - 1)
@@ -757,6 +762,7 @@ Partial Public Class frmRalvaNia
         Next I
         CurPhotoN = dgrdPlayInfo.CurrentCell.RowNumber
         newFrm.ShowDialog()
+        newFrm.Dispose()
 
     End Sub
 
