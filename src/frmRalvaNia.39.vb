@@ -558,9 +558,9 @@ Err:
                     ReDim Preserve OldAndNewClubNameArr(n)
                     OldAndNewClubNameArr(n).OldClubName = DRs(i).Item("CourseOpt2")
                     OldAndNewClubNameArr(n).NewClubName = DRs(i).Item("ClubName")
-                    ' Address must be non-null and at least three characters long. Otherwise the
-                    ' exception goes to the Catch before the file is opened.
-                    OldAndNewClubNameArr(n).KenMame = CStr(DRs(i).Item("Address")).Substring(0, 3)
+                    ' Address must be non-null. Otherwise the exception goes to the Catch before
+                    ' the file is opened. A shorter address gives a shorter prefix.
+                    OldAndNewClubNameArr(n).KenMame = Strings.Left(CStr(DRs(i).Item("Address")), 3)
                 End If
             Next
 
