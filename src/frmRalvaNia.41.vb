@@ -195,7 +195,7 @@ Partial Public Class frmRalvaNia
             DgrdColParam(14).Format = "0.0" 'PAR4H
             DgrdColParam(15).Format = "0.0" 'PAR5H
 
-            DgrdColParam(1).Alignment = "LEFT"
+            DgrdColParam(0).Alignment = "LEFT"
 
         Catch ex As Exception
             ' Err.Description is passed as the MsgBox title, so the error text appears in the
