@@ -76,7 +76,8 @@ Partial Public Class frmRalvaNia
             ' Set before saving. If ScPlayInfoUpdate returns False and this flag has been cleared,
             ' nothing had changed; otherwise the save was stopped.
             PlayDataChangedFlag = True
-            If ScPlayInfoUpdate(False) = False Then
+            Dim saved As Boolean = ScPlayInfoUpdate(False)
+            If saved = False Then
                 If PlayDataChangedFlag = False Then
                     lblPlayInfoUpdateState.Text = "データの入力、変更がありません。"
                 Else
@@ -101,8 +102,8 @@ Partial Public Class frmRalvaNia
             End If
             SetDgrdPlayNamePos()
 
-            ' Only the main button shows the confirmation box.
-            If sender Is btnPlayDataUpdateMain Then
+            ' Only the main button shows the confirmation box, and only after a completed save.
+            If sender Is btnPlayDataUpdateMain AndAlso saved Then
                 MsgBox("入力されたデータを保存しました。")
             End If
         Catch ex As Exception
