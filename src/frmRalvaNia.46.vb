@@ -165,10 +165,10 @@ Partial Public Class frmRalvaNia
                             IsNumeric(dvPlayName.Item(Roop).Item("Par")) Then
                         'Following code will calculate the Par-Average
                         'Following Parpoints include AlbtsPoint, EaglePoint & BirdyPoint
-                        ParDtlSuu = CInt(dvPlayName.Item(Roop).Item("Albts")) + _
-                                                  CInt(dvPlayName.Item(Roop).Item("Eagle")) + _
-                                                   CInt(dvPlayName.Item(Roop).Item("Birdy")) + _
-                                                    CInt(dvPlayName.Item(Roop).Item("Par"))
+                        ParDtlSuu = If(IsNumeric(dvPlayName.Item(Roop).Item("Albts")), CInt(dvPlayName.Item(Roop).Item("Albts")), 0) + _
+                                                  If(IsNumeric(dvPlayName.Item(Roop).Item("Eagle")), CInt(dvPlayName.Item(Roop).Item("Eagle")), 0) + _
+                                                   If(IsNumeric(dvPlayName.Item(Roop).Item("Birdy")), CInt(dvPlayName.Item(Roop).Item("Birdy")), 0) + _
+                                                    If(IsNumeric(dvPlayName.Item(Roop).Item("Par")), CInt(dvPlayName.Item(Roop).Item("Par")), 0)
                         ParTtl = ParTtl + ParDtlSuu
                         ParCnt = ParCnt + 1
                     End If
@@ -489,6 +489,7 @@ Partial Public Class frmRalvaNia
             Dim StYLin0 As Integer = 0
             Dim StYLin1 As Integer = Rect.Top + Rect.Height
 
+            mypen.Dispose()
             mypen = New Pen(Color.Black)
             mypen.Width = 1
             Rect = New System.Drawing.Rectangle(0, StYLin0, StXLin0, StYLin1 - StYLin0)
@@ -516,6 +517,10 @@ Partial Public Class frmRalvaNia
 
         Catch ex As Exception
             MsgBox("", MsgBoxStyle.OkOnly, Err.Description)
+        Finally
+            mypen.Dispose()
+            mybrush.Dispose()
+            g.Dispose()
         End Try
 
     End Sub
@@ -551,6 +556,7 @@ Partial Public Class frmRalvaNia
             Dim StYLin0 As Integer = 0
             Dim StYLin1 As Integer = Rect.Top + Rect.Height
 
+            mypen.Dispose()
             mypen = New Pen(Color.Black)
             mypen.Width = 1
             Rect = New System.Drawing.Rectangle(0, StYLin0, StXLin0, StYLin1 - StYLin0)
@@ -574,6 +580,10 @@ Partial Public Class frmRalvaNia
 
         Catch ex As Exception
             MsgBox("", MsgBoxStyle.OkOnly, Err.Description)
+        Finally
+            mypen.Dispose()
+            mybrush.Dispose()
+            g.Dispose()
         End Try
 
     End Sub
