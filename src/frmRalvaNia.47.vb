@@ -341,8 +341,6 @@ Partial Public Class frmRalvaNia
     End Sub
 
     Private Sub pnlStGraph_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlStGraph.MouseDown
-        Dim ArcPen As Graphics
-        ArcPen = pnlStGraph.CreateGraphics
         Try
             ' Maps a click to a row index. Int floors the column position, then the rows before
             ' the scrolled page are added. Example: X0=40, Dtx=10, click at x=95,
@@ -361,8 +359,6 @@ Partial Public Class frmRalvaNia
     End Sub
 
     Private Sub pnlStAvrgGraph_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlStAvrgGraph.MouseDown
-        Dim ArcPen As Graphics
-        ArcPen = pnlStAvrgGraph.CreateGraphics
         Try
             Dim tmpJx As Integer = Int((e.X - StGraphX0) / StGraphAvrgDtx) + StGrphScrlStep * StColStrt
             ' Unlike the score graph, there is no Y test here, so a click anywhere in the panel's
@@ -378,8 +374,6 @@ Partial Public Class frmRalvaNia
     End Sub
 
     Private Sub pnlStAnalize_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlStAnalize.MouseDown
-        Dim ArcPen As Graphics
-        ArcPen = pnlStAnalize.CreateGraphics
         Dim Dtxh As Integer
         Dim tmpJx As Integer
         Dim StrkStep As Integer
