@@ -467,7 +467,7 @@ Partial Public Class frmRalvaNia
                     GrphRect = New RectangleF(TextX, ScrBaseY + 2, 4 * FontSize, FontSize)
                     ' YearBf still holds the year left by the grid loop above and MonthBf starts
                     ' empty. Changing either changes which columns get year and month labels.
-                    If i = 0 OrElse YearBf <> StrYear Then
+                    If i = StartIdx OrElse YearBf <> StrYear Then
                         GraphForm.DrawString(StrYearLabel, GraphFont, BrushText, GrphRect, Sformat)
                     End If
                     GrphRect = New RectangleF(TextX, ScrBaseY + 2 + FontSize, 2 * FontSize, FontSize)
@@ -953,6 +953,16 @@ Partial Public Class frmRalvaNia
             ' Any exception stops drawing part way through; whatever was already drawn stays on
             ' the panel.
             MsgBox("", MsgBoxStyle.OkOnly, Err.Description)
+        Finally
+            ScorePen.Dispose()
+            BrushScore.Dispose()
+            AvrgPen.Dispose()
+            ParPen.Dispose()
+            BrushPar.Dispose()
+            PuttPen.Dispose()
+            BrushPutt.Dispose()
+            Sformat.Dispose()
+            GraphForm.Dispose()
         End Try
     End Sub
 
