@@ -528,7 +528,7 @@ Partial Public Class frmRalvaNia
             'This loop draws down grid lines()
             BlueDtLnePen.Width = 1.0F
             LineColorBh.Width = 1.0F
-            LineColorBh = New Pen(GridColor)
+            LineColorBh.Color = GridColor
             For RowPanIdx = 0 To 6
                 ParLvl = ColBrwrHoleData(RowPanIdx)
                 If ParLvl < 0 Then Exit For
@@ -540,9 +540,9 @@ Partial Public Class frmRalvaNia
                     ' Every fifth horizontal grid line, at 0, 5, 10 and 15, is darker. There are
                     ' 19 lines, for 0..18.
                     If (ni Mod 5) = 0 Then
-                        BlueDtLnePen = New Pen(BackGroundColor)
+                        BlueDtLnePen.Color = BackGroundColor
                     Else
-                        BlueDtLnePen = New Pen(GridColor)
+                        BlueDtLnePen.Color = GridColor
                     End If
                     ScanY = GrphRelRowPos - FigureY0dy * ni
                     GrphRed.DrawLine(BlueDtLnePen, ScanX0, ScanY, ScanX0 + Cell_Width * (NumOfRecord + 1 - ScrtcRw), ScanY)
@@ -697,6 +697,10 @@ Partial Public Class frmRalvaNia
             ' An error shows its description only as the message box title, with an empty body.
             ' Drawing stops at the step that failed.
             MsgBox("", , Err.Description)
+        Finally
+            BlueDtLnePen.Dispose()
+            LineColorBh.Dispose()
+            GrphRed.Dispose()
         End Try
 
     End Sub
