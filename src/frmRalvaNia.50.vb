@@ -167,6 +167,7 @@ Partial Public Class frmRalvaNia
             PenW0.Width = 1.0F
             For GrLoopi = 0 To PanelGrphSelTop
                 ' Every value divisible by 5 gets a darker line; the rest are light grey.
+                PenW0.Dispose()
                 If (j0max + GrLoopi) Mod 5 = 0 Then
                     PenW0 = New Pen(StGraphColor_0)
                 Else
@@ -240,6 +241,7 @@ Partial Public Class frmRalvaNia
             lblStAvrgGrphStrk.Top = zero_axis_y0 + CInt(durationi5min / 2)
             PenW0.Width = 1.0F
             For GrLoopi = 0 To Curvew1
+                PenW0.Dispose()
                 If (j4max + GrLoopi) Mod 5 = 0 Then
                     PenW0 = New Pen(StGraphColor_0)
                 Else
@@ -291,7 +293,7 @@ Partial Public Class frmRalvaNia
                 ' The month row starts FontSize2 + 5 px below the second band's baseline, and the
                 ' year row one font height above it. zero_axis_y also anchors the third band.
                 zero_axis_y = CInt(zero_axis_y4 + FontSize2 + 5)
-                If Not IsDBNull(StAvgGrDaSelect1(GrLoopi).Item(StAvgScrClmName(0))) OrElse Not IsDate(StAvgGrDaSelect1(GrLoopi).Item(StAvgScrClmName(0))) Then
+                If Not IsDBNull(StAvgGrDaSelect1(GrLoopi).Item(StAvgScrClmName(0))) AndAlso IsDate(CStr(StAvgGrDaSelect1(GrLoopi).Item(StAvgScrClmName(0))).Replace("～", "")) Then
                     ' Any "～" is removed so CDate can parse the text.
                     StDate0 = CDate(CStr(StAvgGrDaSelect1(GrLoopi).Item(StAvgScrClmName(0))).Replace("～", ""))
                     DisplayJY = CStr(cal.GetYear(StDate0))
@@ -315,6 +317,8 @@ Partial Public Class frmRalvaNia
                     PrevDisplayJY = DisplayJY
                     PrevDisplayJM = SoHangMonth0
                 End If
+                Font2.Dispose()
+                GrBrusher4.Dispose()
             Next
 
             ZeroLineDrawYesNo = False
@@ -380,6 +384,7 @@ Partial Public Class frmRalvaNia
                     pnlStAvrgGrphSel.Top = zero_axis_y - 15
                     PenW0.Width = 1.0F
                     For GrLoopi = 1 To Max_j0min4
+                        PenW0.Dispose()
                         If ((GrLoopi - 1) Mod 5) = 0 Then
                             PenW0 = New Pen(StGraphColor_0)
                         Else
@@ -447,6 +452,7 @@ Partial Public Class frmRalvaNia
                     pnlStAvrgGrphSel.Top = zero_axis_y - 15
                     PenW0.Width = 1.0F
                     For GrLoopi = 1 To Max_j0min4
+                        PenW0.Dispose()
                         If ((GrLoopi - 1) Mod 5) = 0 Then
                             PenW0 = New Pen(StGraphColor_0)
                         Else
@@ -586,6 +592,9 @@ Partial Public Class frmRalvaNia
             vscrStAvrgGrph.Maximum += vscrStAvrgGrph.LargeChange
         Catch ex As Exception
             MsgBox("", , Err.Description)
+        Finally
+            PenW0.Dispose()
+            g0.Dispose()
         End Try
     End Sub
 
