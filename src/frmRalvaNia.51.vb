@@ -244,6 +244,9 @@ Partial Public Class frmRalvaNia
                 hstr3 = FontSiko2.GetHeight(Gro)
                 rcF = New RectangleF(MgnLf, MgnTp + (1.5 * hstr + sh2), MgnW, hstr3)
                 Gro.DrawString(ssUriage, FontSiko2, Brushes.Black, rcF, StrFM2)
+                FontSikoFr.Dispose()
+                FontSiko.Dispose()
+                FontSiko2.Dispose()
                 rcT = rcH
                 GiouP = 1.5 * hstr + sh2 + 1.5 * hstr3
             Else
@@ -254,6 +257,7 @@ Partial Public Class frmRalvaNia
                 rcTitle = New RectangleF(MgnLf, MgnTp, MgnW, dgHead)
                 TitlePrintDgrd = srec2 & TitlePrintDgrd
                 Gro.DrawString(TitlePrintDgrd, Fontdgr, Brushes.Black, rcTitle, StrFM2)
+                Fontdgr.Dispose()
                 rcT = rcTitle
                 ' The 27-hole blank-card title already holds line breaks, so its measured height
                 ' is used as is. Other titles get a 1.5 line gap.
@@ -340,6 +344,7 @@ Partial Public Class frmRalvaNia
                 dgLeft = dgLeft + WidID(iColm)
                 Gro.DrawLine(myPen, dgLeft, rcR.Top, dgLeft, dgTop)
             Next
+            FontSikoSh.Dispose()
             Dim FontRed As Font = New Font("ＭＳ ゴシック", 10, FontStyle.Bold)
             Dim FSredt As New StringFormat()
             Dim PageMaxRow As Integer
@@ -353,6 +358,7 @@ Partial Public Class frmRalvaNia
                 Gro.DrawString("(" & CType(iPrintDgrdPage, String) & "/" & CType(PageMaxRow, String) & ")", FontRed, Brushes.Black, rcT, FSredt)
             End If
 
+            FontRed.Dispose()
             ppea.HasMorePages = (PageRowed < Maxrow)  '次のページがあるかを設定
             iPrintDgrdPage = iPrintDgrdPage + 1 '次のページに
             ' The counter goes back to 1 after the last page. A preview followed by a print from
@@ -419,9 +425,9 @@ Partial Public Class frmRalvaNia
                         End If
                     End If
                     If iColm = 0 Then
-                        S = S & strR      'データグリッド印刷
+                        S = S & CsvQuote(strR)      'データグリッド印刷
                     Else
-                        S = S & csvDelimiter & strR      'データグリッド印刷
+                        S = S & csvDelimiter & CsvQuote(strR)      'データグリッド印刷
                     End If
                 Next
                 S = S & vbCrLf     'データグリッド印刷
@@ -443,9 +449,8 @@ Partial Public Class frmRalvaNia
                     strExt = strBox.Substring(intPos)
                     If strExt <> ".csv" Then
                         MsgBox("拡張子は自動的に 'csv' が付けられます。")
-                        ' Replace changes every occurrence of the extension text in the name, not
-                        ' only the last one.
-                        strBox = strBox.Replace(strExt, ".csv")
+                        ' Only the last extension in the name is changed.
+                        strBox = strBox.Substring(0, intPos) & ".csv"
                     End If
                 Else '拡張子を含んでいない場合
                     strBox &= ".csv"
@@ -498,6 +503,13 @@ Partial Public Class frmRalvaNia
             ' it is overwritten.
             Return True
         End Try
+    End Function
+
+    Private Function CsvQuote(ByVal Value As String) As String
+        If Value.IndexOfAny(New Char() {","c, """"c}) >= 0 Then
+            Return """" & Value.Replace("""", """""") & """"
+        End If
+        Return Value
     End Function
 #End Region
 
