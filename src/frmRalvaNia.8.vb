@@ -121,6 +121,7 @@ Partial Public Class frmRalvaNia
         Dim InitFN As String = ""
         Dim CompeInitFN As String = ""
         Dim RefFN As String = ""
+        Dim WorkSaved As Boolean = False
 
         '初期化ファイル
         InitFN = RalvaNiaStartUpPath & "\RalvaNia.mdb"
@@ -156,6 +157,7 @@ Partial Public Class frmRalvaNia
                 File.Copy(InitFN, UsrDataPath, True)    'コンペモードのときはデータを退避
 
             End If  'UsrDataMode
+            WorkSaved = True
 
             '複製を作成：選んだコンペのデータを新しい名称のファイルにコピーして、それを開く
             If CompeDuplicateName <> "" Then
@@ -211,6 +213,11 @@ Partial Public Class frmRalvaNia
 
         Catch ex As Exception
             MsgBox("データ処理でエラーが発生しました。SetNewCompeData() ERROR", MsgBoxStyle.OkOnly, Err.Description)
+            If WorkSaved And UserDataMode = 2 Then
+                'プライベートデータを作業ファイルに戻す
+                File.Copy(UsrBackupPath, InitFN, True)
+                FillRalvaNia()
+            End If
 
         End Try
 
@@ -288,6 +295,7 @@ Partial Public Class frmRalvaNia
         Dim TmpDBFN As String = ""
         Dim RefFN As String = RalvaNiaStartUpPath & "\RefRalvaNia.mdb"
         Dim SampleFN As String = RalvaNiaStartUpPath & "\SampleRalvaNia.mdb"
+        Dim Upgrading As Boolean = False
 
 
         Try
@@ -350,6 +358,7 @@ Partial Public Class frmRalvaNia
 
                         ' The working file is replaced with the reference layout and loaded
                         ' before DbVersionUpDB runs.
+                        Upgrading = True
                         File.Copy(RefFN, InitFN, True)
                         FillRalvaNia()
 
@@ -363,6 +372,7 @@ Partial Public Class frmRalvaNia
                         End If
 
                         FillRalvaNia()
+                        Upgrading = False
 
                     End If   '=RefRalvaNiaFN
                     '------------------------
@@ -453,6 +463,9 @@ Partial Public Class frmRalvaNia
 
         Catch ex As Exception
             MsgBox("データ処理でエラーが発生しました。　CheckAndMakeUserData() エラー", MsgBoxStyle.OkOnly, Err.Description)
+            If Upgrading Then
+                File.Copy(TmpDBFN, InitFN, True)
+            End If
             Cursor = Cursors.Default
             Return False
 
