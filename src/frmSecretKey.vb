@@ -83,21 +83,33 @@ Public Class frmSecretKey
         End If
 
         '書き込むファイルストリームを開く
-        Dim sw As New System.IO.StreamWriter(writeFileName, _
-            False, System.Text.Encoding.GetEncoding("sjis"))
-        Dim sr As System.IO.StreamReader
-        sr = New System.IO.StreamReader(cs, _
-            System.Text.Encoding.GetEncoding("sjis"))
+        Dim wfs As System.IO.FileStream = Nothing
+        Try
+            wfs = New System.IO.FileStream( _
+                writeFileName, System.IO.FileMode.Create, System.IO.FileAccess.Write)
 
-        '読み込み、書き込む
-        sw.Write(sr.ReadToEnd)
-
-        '閉じる
-        sw.Flush()
-        sr.Close()
-        sw.Close()
-        cs.Close()
-        rfs.Close()
+            '読み込み、書き込む
+            Dim buf(4095) As Byte
+            Dim len As Integer = cs.Read(buf, 0, buf.Length)
+            Do While len > 0
+                wfs.Write(buf, 0, len)
+                len = cs.Read(buf, 0, buf.Length)
+            Loop
+        Catch
+            If wfs IsNot Nothing Then
+                wfs.Close()
+                System.IO.File.Delete(writeFileName)
+            End If
+            Throw
+        Finally
+            '閉じる
+            If wfs IsNot Nothing Then wfs.Close()
+            Try
+                cs.Close()
+            Finally
+                rfs.Close()
+            End Try
+        End Try
     End Sub
 
 #End Region
