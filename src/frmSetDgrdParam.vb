@@ -88,9 +88,9 @@ Public Class frmSetDgrdParam
 
         For i = 0 To UBound(DgrdColParam)
             DgrdColParam(i).EnPrint = ChkColEn(i).Checked
-            ' Non-numeric text keeps the width held in OldColparam. MaxLength 3 caps entries at
-            ' 999.
-            If IsNumeric(txtColWidth(i).Text) Then
+            ' Non-numeric text or a width below 1 keeps the width held in OldColparam. MaxLength 3
+            ' caps entries at 999.
+            If IsNumeric(txtColWidth(i).Text) AndAlso CInt(txtColWidth(i).Text) > 0 Then
                 DgrdColParam(i).Width = CInt(txtColWidth(i).Text)
             Else
                 DgrdColParam(i).Width = OldColparam(i).Width
@@ -199,9 +199,10 @@ Public Class frmSetDgrdParam
             ' 298.
             pnlColHeaderName.Height = txtColWidth(wMaxRow).Top + wLinePitColW + 10
 
-            ' The width is taken from the first band only, which is always the widest because it
-            ' holds up to 10 slots.
+            ' The width is taken from the first band, or from the last column when the third band
+            ' holds more than 10 slots and so extends further right.
             wMaxBlock = Math.Min(wSakaiColPitch - 1, wMaxRow)    'Print項目数が，ブロック数以下の時、Print項目の数
+            If wMaxRow >= 3 * wSakaiColPitch Then wMaxBlock = wMaxRow
             pnlColHeaderName.Width = txtColHeaderName(wMaxBlock).Left + txtColHeaderName(wMaxBlock).Width + wSaakuru
 
         Catch ex As Exception
