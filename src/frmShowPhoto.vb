@@ -90,9 +90,9 @@ Public Class frmShowPhoto
       Do While (strFind <> "")
         nIndex = strFind.IndexOf("_")
         ' With Option Compare Text this match ignores case. A matching prefix with a non-numeric
-        ' suffix makes the conversion throw, and MaxSubN then keeps its old value.
+        ' suffix counts as 0.
         If nIndex > 0 AndAlso strFind.Substring(0, nIndex) = PhotoFileName Then
-          cnt = CType(strFind.Substring(nIndex + 1), Integer)
+          If Not Integer.TryParse(strFind.Substring(nIndex + 1), cnt) Then cnt = 0
         Else
           cnt = 0
         End If
@@ -109,10 +109,11 @@ Public Class frmShowPhoto
   Private Function CreateImage(ByVal filename As String) As Image
     ' Reading through a stream rather than Image.FromFile keeps the image from holding the file
     ' open, so delete and rename can still reach it.
-    Dim fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-    Dim img As Image = Image.FromStream(fs)
-    fs.Close()
-    CreateImage = img
+    Using fs As New System.IO.FileStream(filename, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+      Using src As Image = Image.FromStream(fs)
+        CreateImage = New Bitmap(src)
+      End Using
+    End Using
   End Function
   Private Sub ShowGolfPhoto()
     Dim Photo As Image
@@ -136,6 +137,7 @@ Public Class frmShowPhoto
           picShowPhoto.Height = iHeight
         Else
         End If
+        ClearGamen()
         picShowPhoto.Image = Photo
       End If
     Catch ex As Exception
@@ -173,7 +175,7 @@ Public Class frmShowPhoto
         MsgBox("このファイルは 画像 データではありません。")
         Exit Sub
       End If
-      If Dir(GolfPhotoPath, FileAttribute.Normal) <> "" Then
+      If MaxSubN > 0 Then
         If MsgBox("この画像を登録しますか。", MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
           Exit Sub
         Else

@@ -431,7 +431,7 @@ Public Class ScoreTests
                                                                 End Sub)
             Dim seen As New List(Of String)
             host.Answer(Dialog(Of frmShowPhoto)(Sub(d)
-                                                    host.Answer(pick(img), pick(img), pick(Path.Combine(host.Folder, "RefRalvaNia.mdb")))
+                                                    host.Answer(pick(img), pick(img), DialogResult.OK, pick(Path.Combine(host.Folder, "RefRalvaNia.mdb")))
                                                     d.btnUpdatePhoto.PerformClick()
                                                     d.btnUpdatePhoto.PerformClick()
                                                     d.btnUpdatePhoto.PerformClick()
@@ -447,6 +447,7 @@ Public Class ScoreTests
             f.btnShowPhoto.PerformClick()
             Assert.Equal({Today.ToString("yyyy'/'MM'/'dd") & "  湘南しおかぜゴルフ倶楽部 True 2", "2026/10/31  丹沢みどりヶ丘カントリークラブ True"}, seen)
             Assert.Contains(host.Messages, Function(m) m = "このファイルは 画像 データではありません。")
+            Assert.Equal(1L, host.Messages.LongCount(Function(m) m = "この画像を登録しますか。"))   ' the second photo only
             Assert.Equal({"PH00011_1"}, Directory.GetFiles(photos).Select(Function(p) Path.GetFileName(p)))
         End Using
     End Sub
