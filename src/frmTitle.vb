@@ -8,6 +8,16 @@ Public Class frmTitle
 
     End Sub
 
+    Private Sub frmTitle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+
+        If picTitleImage.Image IsNot Nothing Then
+            Dim img As System.Drawing.Image = picTitleImage.Image
+            picTitleImage.Image = Nothing
+            img.Dispose()
+        End If
+
+    End Sub
+
     '------------------------------------
     '# タイトル画面の表示
     Public Sub ShowTitleCover()
