@@ -89,6 +89,14 @@ Public Class frmUserNameDia
                 End If
             Next
 
+            '3 予約された名前のチェック
+            For i = 0 To MasterKeyNames.Length - 1
+                If Trim(txtMunInput1.Text) = MasterKeyNames(i) Then
+                    MsgBox("この名前は使用できません。")
+                    Return False
+                End If
+            Next
+
             Return True
 
 
