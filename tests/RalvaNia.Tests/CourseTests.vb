@@ -378,6 +378,8 @@ Public Class CourseTests
             host.Answer(DialogResult.OK)
             MouseUp(f.txtClubName)
             f.txtClubName.Text = "Beta CC"
+            host.Answer(DialogResult.No)                 ' 入力取消, then No: the edit is kept
+            MouseUp(f.btnCourseInfoInputCancel)
             host.Answer(DialogResult.Yes, DialogResult.OK)
             f.tabRalvaNia.SelectedTab = f.tpgScore
             Assert.Contains("「Beta Country Club」 は、「Beta CC」 にゴルフ場名が変更されました。", host.Messages)

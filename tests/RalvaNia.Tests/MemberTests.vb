@@ -89,6 +89,13 @@ Public Class MemberTests
             Assert.Contains("本人は削除できません。", host.Messages)
             Assert.Null(Member(f, "鈴木　健二"))
             Assert.Equal(4, f.DsRalvaNia1.T_PlayName.Select("Name = '鈴木　健二_'").Length)
+            ClickCell(f.dgrdMeibo, Row(f, "仮一"), 0)     ' the current cell stays on 仮一, 仮二 is selected
+            f.dgrdMeibo.UnSelect(Row(f, "仮一"))
+            f.dgrdMeibo.Select(Row(f, "仮二"))
+            host.Answer(DialogResult.Yes)
+            f.btnMeiboDelete.PerformClick()
+            Assert.Null(Member(f, "仮二"))
+            Assert.NotNull(Member(f, "仮一"))
 
             host.Answer(DialogResult.Yes)
             Hold(Keys.Shift, Sub() f.btnMeiboDelete.PerformClick())
@@ -487,13 +494,15 @@ Public Class MemberTests
                     Next
                     SetHoles(p, p.rbtnPeMode5, 1, 2, 3, 4, 5, 6, 7, 12, 13)   ' two par 5s in the front nine: 3 in all
                     p.btnPeriaSet.PerformClick()
+                    SetHoles(p, p.rbtnPeMode3, 1, 2, 4, 7, 8, 10)   ' 2/2/2, but both par 3s and par 5s in the front nine
+                    p.btnPeriaSet.PerformClick()
                     p.btnPeriaCansel.PerformClick()
                 End Sub
             host.Answer(auto)
             f.btnScCompeHdcp.PerformClick()
             Assert.Equal({"2/2/2", "2/8/2", "2/5/2", "0/0/0"}, counts)
             Assert.Contains("この競技方式は自動ではで設定できません。", host.Messages)
-            Assert.Contains("隠しホールの設定が正しくありません。", host.Messages)
+            Assert.Equal(2L, host.Messages.LongCount(Function(m) m = "隠しホールの設定が正しくありません。"))
             Assert.Equal(4, CInt(f.DsRalvaNia1.T_CompeParam.Rows.Find(1)("HdcpMode")))
         End Using
     End Sub

@@ -193,6 +193,12 @@ Public Class ScoreTests
             Raise(f.pnlDt1.Controls(0), "OnClick", EventArgs.Empty)
             f.btnPlayDataUpdateMain.PerformClick()
             Assert.Contains(host.Messages, Function(m) m = "入力されたデータを保存しました。")
+            f.DsRalvaNia1.T_Init.Rows(0)("IniOpt2") = "Y"  ' スコア保存のメッセージ: its Cancel stops the save
+            host.Messages.Clear()
+            host.Answer(DialogResult.Cancel)
+            f.btnPlayDataUpdateMain.PerformClick()
+            Assert.Contains(host.Messages, Function(m) m.EndsWith("のデータが保存されます。"))
+            Assert.DoesNotContain("入力されたデータを保存しました。", host.Messages)
             Assert.Equal(Today, CDate(f.DsRalvaNia1.T_CourseInfo.Rows.Find(1)("LastPlayDate")))
             f.btnMovePlayNext.PerformClick()            ' an older round, changed and left with the tab
             host.Answer(DialogResult.Yes)
