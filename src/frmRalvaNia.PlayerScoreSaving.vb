@@ -748,12 +748,8 @@ Partial Public Class frmRalvaNia
         Dim CurRow As Integer
         Dim I As Integer
 
-        newFrm = New frmShowPhoto
         CurRow = dgrdPlayInfo.CurrentCell.RowNumber
-        If dvPlayInfo.Count < 1 Then
-            newFrm.Dispose()
-            Exit Sub
-        End If
+        If dvPlayInfo.Count < 1 Then Exit Sub
         ' Passes every round ID in the current view order, plus the current row index, to the
         ' photo form. An empty view returns before the form is shown.
         ReDim PlayInfoIDArr(dvPlayInfo.Count - 1)
@@ -761,6 +757,7 @@ Partial Public Class frmRalvaNia
             PlayInfoIDArr(I) = dvPlayInfo(I).Item("ID")
         Next I
         CurPhotoN = dgrdPlayInfo.CurrentCell.RowNumber
+        newFrm = New frmShowPhoto
         newFrm.ShowDialog()
         newFrm.Dispose()
 
